@@ -74,6 +74,7 @@ Partial Public Class Main
         End If
 
         Dim t9 As New Thread(AddressOf CpuFresher)
+        t9.IsBackground = True
         t9.Start()
         Me.FreshSpeedText.Text = freshSpeed
 

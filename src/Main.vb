@@ -45,6 +45,7 @@ Partial Public Class Main
     Dim hor As Integer
     Dim tempBat As Integer
     Dim xpkjWidth As Integer
+    Dim ActionNum As Integer
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer

@@ -214,30 +214,30 @@ Partial Public Class Main
     Private Sub HideNav_Click(sender As Object, e As EventArgs) Handles HideNav.Click
         ' An empty package box applies the mode to every app with "*". Otherwise the text is used
         ' as the package list exactly as typed.
-        If pkg.Text = "" Then
+        If ExPkg.Text = "" Then
             ' policy_control holds a single value, so each of these buttons replaces whatever mode
             ' was set before.
             SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.navigation=*")
         Else
-            SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.navigation=" & pkg.Text)
+            SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.navigation=" & ExPkg.Text)
         End If
         SnackBar(Me, "沉浸导航栏", 3000)
     End Sub
 
     Private Sub HideSta_Click(sender As Object, e As EventArgs) Handles HideSta.Click
-        If pkg.Text = "" Then
+        If ExPkg.Text = "" Then
             SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.status=*")
         Else
-            SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.status=" & pkg.Text)
+            SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.status=" & ExPkg.Text)
         End If
         SnackBar(Me, "沉浸状态栏", 3000)
     End Sub
 
     Private Sub HideBoth_Click(sender As Object, e As EventArgs) Handles HideBoth.Click
-        If pkg.Text = "" Then
+        If ExPkg.Text = "" Then
             SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.full=*")
         Else
-            SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.full=" & pkg.Text)
+            SC("adb -s " & ConnDevice.Text & " shell settings put global policy_control immersive.full=" & ExPkg.Text)
         End If
         SnackBar(Me, "全部沉浸", 3000)
     End Sub

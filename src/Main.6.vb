@@ -138,9 +138,9 @@ aa:
     End Sub
 
     Private Sub BatStaStart_Click(sender As Object, e As EventArgs) Handles BatStaStart.Click
-        ' The click count toggles sampling. Odd counts start and even counts stop: n=1 gives 0.5
-        ' Mod 1 = 0.5 and starts, while n=2 gives 1 Mod 1 = 0 and stops.
-        n += 1
+        ' The button's own click count toggles sampling. Odd counts start and even counts stop:
+        ' iAT=1 gives 0.5 Mod 1 = 0.5 and starts, while iAT=2 gives 1 Mod 1 = 0 and stops.
+        iAT += 1
         '采样时间设置区域
         Dim sampleSel = SampleBat.SelectedItem.ToString
         ' The interval is set on every click, even one that stops. An unlisted item keeps the
@@ -160,7 +160,7 @@ aa:
                 TimerBat.Interval = 60000
         End Select
         time = 0
-        If (n / 2) Mod 1 = 0 Then
+        If (iAT / 2) Mod 1 = 0 Then
         Else
             batSta.Text = ""
 

@@ -219,7 +219,7 @@ Partial Public Class Main
         Dim Err As Integer = 0
         Dim total As Integer = filePath.Length
         For Each fpath As String In filePath
-            fileName = Split(fpath, "\")
+            fileName = Split(fpath, IO.Path.DirectorySeparatorChar)
             Dim Result = runCmd.SC("adb -s " & ConnDevice.Text & " push """ & fpath & """ """ & My.Settings.pushFilePath & fileName(UBound(fileName)) & """")
             ' adb push reports "pushed" on success. Any other output counts as a failure and is
             ' appended to the log.

@@ -8,8 +8,15 @@ Namespace My
 
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
 
+        Private Shared addedHandler As Boolean
+
+        ' Saves the settings when the application shuts down, if My.Application asks for it.
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
+                If Not addedHandler Then
+                    addedHandler = True
+                    AddHandler My.Application.Shutdown, Sub() If My.Application.SaveMySettingsOnExit Then defaultInstance.Save()
+                End If
                 Return defaultInstance
             End Get
         End Property

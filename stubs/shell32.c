@@ -1,0 +1,12 @@
+/* Stand-in for Windows shell32.dll, loaded by Mono as libshell32.so: ShellExecuteA reports the
+   operation and the target it was asked to open on standard output, and returns 42 (success). */
+#include <stdio.h>
+#include <stdint.h>
+
+int64_t ShellExecuteA(int64_t hwnd, const char *op, const char *file, const char *params,
+                      const char *dir, int64_t show)
+{
+    printf("ShellExecuteA: %s %s\n", op ? op : "", file ? file : "");
+    fflush(stdout);
+    return 42;
+}

@@ -218,14 +218,14 @@ Partial Public Class Main
         Catch
             batLabel.Text = "电池信息：" & "N/A"
         End Try
-        ' The flag is set after the first device read whatever the brand, so this notice is shown
-        ' at most once.
+        ' The flag is set at the first device read whatever the brand, before the notice, so a
+        ' second read running at the same time does not show it again.
         If My.Settings.miSafeDebug = False Then
+            My.Settings.miSafeDebug = True
             Dim vb1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand")
             If vb1.Contains("Redmi") Or vb1.Contains("Xiaomi") Or vb1.Contains("BlackShark") Then
                 runCmd.Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
             End If
-            My.Settings.miSafeDebug = True
             My.Settings.Save()
         End If
     End Sub

@@ -84,7 +84,7 @@ aa:
             opa = 1
             ChangeOpaPlus.Enabled = False
         Else
-            opa += 0.1
+            opa = Math.Round(opa + 0.1, 1)
             Me.Opacity = opa
 
         End If
@@ -101,7 +101,7 @@ aa:
             opa = 0.3
             ChangeOpaMinus.Enabled = False
         Else
-            opa -= 0.1
+            opa = Math.Round(opa - 0.1, 1)
             Me.Opacity = opa
 
         End If

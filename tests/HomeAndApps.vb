@@ -25,7 +25,7 @@ Public Class HomeAndApps
 
     <Fact>
     Public Sub Job01_StartOpensWithSavedSettingsRefusesWithoutKitAndWaitsForADevice()
-        Assert.Equal("搞机工具箱", App.Main.Text)
+        Assert.Equal("ADB工具箱", App.Main.Text)
         Assert.Equal("品牌：Google", App.Started("brand").ToString.Trim)
         Assert.Equal(App.Saved("StartPageIndex"), App.Started("tab"))
         Assert.Equal(Color.FromArgb(&HFF3F51B5), App.Started("primary"))

@@ -451,12 +451,12 @@ Module Phone
                     b(k) = s(k)
                 Next
                 Dim tf = Function(k As String) If(b(k) = "0" OrElse b(k) = "false", "false", "true")
+                ' An empty max_voltage leaves its line out, as older phones print no such line.
                 Say($"Current Battery Service state:{If(s.D.Count > 0, vbLf & "  (UPDATES STOPPED -- use 'reset' to restart)", "")}
   AC powered: {tf("ac")}
   USB powered: {tf("usb")}
   Wireless powered: {tf("wireless")}
-  Max charging current: {b("max_current")}
-  Max charging voltage: {b("max_voltage")}
+  Max charging current: {b("max_current")}{If(b("max_voltage") = "", "", vbLf & "  Max charging voltage: " & b("max_voltage"))}
   Charge counter: {b("counter")}
   status: {b("status")}
   health: {b("health")}

@@ -345,15 +345,20 @@ Public Class Child
     ' Waits for a window of that text not clicked before (a dialog's button, say), runs before (if
     ' given) and clicks inside it.
     Public Sub Click(text As String, Optional before As Action = Nothing)
-        Dim limit = Now.AddSeconds(App.Timeout)
-        Do While Not Windows(text).Except(clicked).Any
+        Dim limit = Now.AddSeconds(App.Timeout), ids As New List(Of String)
+        Do While ids.Count = 0
             If Now > limit Then Assert.Fail("no window """ & text & """ after " & App.Timeout & " s")
             If run.HasExited Then Assert.Fail("the program ended before showing """ & text & """")
             Threading.Thread.Sleep(200)
+            ' Mono may replace a window just after showing it: its ids are read again after a pause.
+            If Windows(text).Except(clicked).Any Then
+                before?.Invoke()
+                before = Nothing
+                Threading.Thread.Sleep(300)
+                ids = Windows(text).Except(clicked).ToList
+            End If
         Loop
-        before?.Invoke()
-        Threading.Thread.Sleep(300)
-        Dim id = Windows(text).Except(clicked).OrderBy(Function(window) CLng(window)).Last
+        Dim id = ids.OrderBy(Function(window) CLng(window)).Last
         clicked.Add(id)
         Process.Start("xdotool", "mousemove --window " & id & " 10 10 click 1").WaitForExit()
     End Sub

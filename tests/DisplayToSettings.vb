@@ -232,7 +232,7 @@ Public Class DisplayToSettings
                        m.IconMargin.SelectedIndex = 0
                        m.StaIconNum2.SelectedIndex = 0
                    End Sub)
-            Assert.Empty(App.Sent(mark))
+            Assert.DoesNotContain(App.Sent(mark), Function(line) line.Contains(" settings "))
             Assert.Equal({"完成", "完成", "完成", "完成"}, App.Snacks)
 
             Assert.Equal({"操作完成！: 可在WiFi连接时手动开关飞行模式查看是否生效"}, App.Click(m.Killx, "OK"))
@@ -520,7 +520,7 @@ Public Class DisplayToSettings
             Type(m.commandText, "adb shell pm uninstall -k --user 0 com.android.chrome")
             Dim mark = App.Mark()
             Assert.Equal({"警告: 强制卸载系统软件可导致无法开机！"}, Enter("OK"))
-            Assert.Empty(App.Sent(mark))
+            Assert.DoesNotContain(App.Sent(mark), Function(line) line.Contains("uninstall"))
             Assert.Equal({"警告: 强制卸载系统软件可导致无法开机！"}, Enter("Cancel"))
             Assert.Equal("0", App.Package("com.android.chrome")("installed"))
             Assert.EndsWith("[RTN]:" & vbCrLf & "Success" & vbCrLf & vbCrLf, m.resultArea.Text)

@@ -16,6 +16,7 @@
 '   App.Click(control, answers...)   PerformClick through App.UI; the control must be on the tab shown.
 '   App.Tab(n, answers...)   shows tab n (via tab 9 when n is shown already, so the visit is fresh).
 '   App.Mouse(control, "MouseUp"|"MouseMove"|"MouseWheel", button, answers...)   raises the event.
+'   App.Raise(control, name, e, answers...)   raises any event through its On method; App.Type(box, text).
 '   App.WaitFor(condition, what) or App.WaitFor(expected text, Function() actual text) waits up to
 '                        20 s, answering notices. App.Snacks: texts of the snackbars seen since the
 '                        last ResetPhone. App.Errors: exceptions of the program's UI thread.
@@ -120,9 +121,19 @@ Public NotInheritable Class App
 
     ' Raises a mouse event of the control as the mouse would, e.g. Mouse(Main.LSBtn, "MouseUp", MouseButtons.Right).
     Public Shared Function Mouse(control As Control, name As String, button As MouseButtons, ParamArray answers() As Object) As List(Of String)
-        Dim raise = GetType(Control).GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Return UI(Sub() raise.Invoke(control, {New MouseEventArgs(button, 1, control.Width \ 2, control.Height \ 2, If(name = "MouseWheel", 120, 0))}), answers)
+        Return Raise(control, name, New MouseEventArgs(button, 1, control.Width \ 2, control.Height \ 2, If(name = "MouseWheel", 120, 0)), answers)
     End Function
+
+    ' Raises any event of the control through its On method, e.g. a label's Click or a KeyDown.
+    Public Shared Function Raise(control As Control, name As String, e As EventArgs, ParamArray answers() As Object) As List(Of String)
+        Dim handler = GetType(Control).GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Return UI(Sub() handler.Invoke(control, {e}), answers)
+    End Function
+
+    ' Types text into a box, as the user would.
+    Public Shared Sub Type(box As Control, text As String)
+        UI(Sub() box.Text = text)
+    End Sub
 
     Public Shared Sub WaitFor(condition As Func(Of Boolean), what As String, Optional seconds As Integer = 20)
         Dim limit = Now.AddSeconds(seconds), stray As New List(Of String)

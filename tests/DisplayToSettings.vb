@@ -10,18 +10,8 @@ Public Class DisplayToSettings
         App.ResetPhone()
     End Sub
 
-    Shared Sub Type(box As Control, text As String)
-        App.UI(Sub() box.Text = text)
-    End Sub
-
-    ' Raises an event that App.Click and App.Mouse do not: a label's click, a key press.
-    Shared Function Raise(control As Control, name As String, e As EventArgs, ParamArray answers() As Object) As List(Of String)
-        Dim handler = GetType(Control).GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Return App.UI(Sub() handler.Invoke(control, {e}), answers)
-    End Function
-
     Shared Function Enter(ParamArray answers() As Object) As List(Of String)
-        Return Raise(App.Main.commandText, "KeyDown", New KeyEventArgs(Keys.Enter), answers)
+        Return App.Raise(App.Main.commandText, "KeyDown", New KeyEventArgs(Keys.Enter), answers)
     End Function
 
     ' A form the program opens with Show(), found among the open forms.
@@ -86,7 +76,7 @@ Public Class DisplayToSettings
         Try
             App.UI(Sub() m.DensType.SelectedIndex = 0)
             Assert.Equal("DPI", m.DensNum.Hint)
-            Type(m.DensNum, "480")
+            App.Type(m.DensNum, "480")
             blank()
             App.Click(m.ChangeDens)
             Assert.Equal("480", App.Key("device.txt", "density_override"))
@@ -94,13 +84,13 @@ Public Class DisplayToSettings
 
             App.UI(Sub() m.DensType.SelectedIndex = 1)
             Assert.Equal("DP", m.DensNum.Hint)
-            Type(m.DensNum, "411")
+            App.Type(m.DensNum, "411")
             App.Click(m.ChangeDens)
             Assert.Equal("420", App.Key("device.txt", "density_override"))
             App.WaitFor(Function() m.DensNow.Text.Trim = "显示密度(DPI)：420   最小宽度(dp)：411", "the density set as dp")
 
-            Type(m.ResoX, "720")
-            Type(m.ResoY, "1600")
+            App.Type(m.ResoX, "720")
+            App.Type(m.ResoY, "1600")
             App.Click(m.ChangeReso)
             Assert.Equal("720x1600", App.Key("device.txt", "size_override"))
             blank()
@@ -118,7 +108,7 @@ Public Class DisplayToSettings
         Finally
             App.UI(Sub() m.DensType.SelectedIndex = 0)
             For Each box In {m.DensNum, m.ResoX, m.ResoY}
-                Type(box, "")
+                App.Type(box, "")
             Next
         End Try
     End Sub
@@ -254,7 +244,7 @@ Public Class DisplayToSettings
         App.Tab(3)
         Try
             For Each target In {Bili, ""}
-                Type(m.ExPkg, target)
+                App.Type(m.ExPkg, target)
                 For Each mode In {(m.HideNav, "navigation"), (m.HideSta, "status"), (m.HideBoth, "full")}
                     App.Click(mode.Item1)
                     Assert.Equal("immersive." & mode.Item2 & "=" & If(target = "", "*", target), App.Key("global.txt", "policy_control"))
@@ -264,7 +254,7 @@ Public Class DisplayToSettings
             Assert.Equal("immersive.full=null", App.Key("global.txt", "policy_control"))
             Assert.Equal({"沉浸导航栏", "沉浸状态栏", "全部沉浸", "沉浸导航栏", "沉浸状态栏", "全部沉浸", "已恢复"}, App.Snacks)
         Finally
-            Type(m.ExPkg, "")
+            App.Type(m.ExPkg, "")
         End Try
     End Sub
 
@@ -299,12 +289,12 @@ Public Class DisplayToSettings
             App.Click(m.RestoreBat)
             Assert.Empty(BatterySet())
 
-            Type(m.BatPer, "20")
+            App.Type(m.BatPer, "20")
             Assert.Equal({"二次确认: 修改电量为 20% ?"}, App.Click(m.ChangeBatPer, "Cancel"))
             Assert.Empty(BatterySet())
-            Type(m.BatPer, "50")
+            App.Type(m.BatPer, "50")
             App.Click(m.ChangeBatPer, "OK")
-            Type(m.BatVol, "36.5")
+            App.Type(m.BatVol, "36.5")
             Assert.Equal({"二次确认: 修改电池温度为 36.5℃ ?"}, App.Click(m.ChangeBatVol, "OK"))
             Assert.Equal({"level=50", "temp=365"}, BatterySet())
             App.WaitFor(Function() m.BatReadInfo.Text.Contains("  level: 50" & vbCrLf & "  scale: 100" & vbCrLf & "  voltage: 4123" & vbCrLf & "  temperature: 365"), "the dump with the set values")
@@ -314,8 +304,8 @@ Public Class DisplayToSettings
                            s.Checked = False
                        Next
                    End Sub)
-            Type(m.BatPer, "")
-            Type(m.BatVol, "")
+            App.Type(m.BatPer, "")
+            App.Type(m.BatVol, "")
         End Try
     End Sub
 
@@ -354,7 +344,7 @@ Public Class DisplayToSettings
             Assert.Equal("开始", m.BatStaStart.Text)
             Assert.False(m.TimerBat.Enabled)
 
-            Raise(m.Label36, "Click", EventArgs.Empty)
+            App.Raise(m.Label36, "Click", EventArgs.Empty)
             App.UI(Sub() Application.DoEvents())
             Assert.Equal(450, m.Width)
             Assert.Equal(40, m.MaterialCard9.Left)
@@ -401,15 +391,15 @@ Public Class DisplayToSettings
         Next
         Assert.Equal("当前倍数：1.2x", m.FontInfo.Text)
 
-        Type(m.LockScrDura, "60")
+        App.Type(m.LockScrDura, "60")
         Assert.Equal({"二次确认: 修改自动锁屏时间为 60s ?"}, App.Click(m.AutoLockScreen, "OK"))
         Assert.Equal("60000", App.Key("system.txt", "screen_off_timeout"))
         Assert.Equal("当前锁屏时间：60 s", m.LockDuraNow.Text)
-        Type(m.LockScrDura, "15")
+        App.Type(m.LockScrDura, "15")
         App.Click(m.AutoLockScreen, "Cancel")
         Assert.Equal("60000", App.Key("system.txt", "screen_off_timeout"))
         Assert.Equal({"设定倍数：1.2x", "窗口动画倍数：2x", "过渡动画倍数：3x", "程序动画倍数：0x", "已修改自动锁屏时间为 60s"}, App.Snacks)
-        Type(m.LockScrDura, "")
+        App.Type(m.LockScrDura, "")
     End Sub
 
     <Fact>
@@ -483,10 +473,10 @@ Public Class DisplayToSettings
             App.Click(touch.SwipeBtn)
             App.Click(Opened(Of sysCtl2Gen)(m.SysSimu).RecBtn)
             Dim soft = Opened(Of softSimu2Gen)(m.SoftSimu)
-            Type(soft.Pkg, Bili)
+            App.Type(soft.Pkg, Bili)
             App.Click(soft.StopBtn)
             Dim control = Opened(Of runCtl2Gen)(m.ScriptSimu)
-            Type(control.Secs, "5")
+            App.Type(control.Secs, "5")
             App.Click(control.DelayBtn)
             App.UI(Sub() m.AutoDelay.Checked = True)
             App.Click(keys.BackBtn)
@@ -512,12 +502,12 @@ Public Class DisplayToSettings
         WaitForDevices()
         Assert.Equal("当前模式：ADB" & vbCrLf & "List of devices attached" & vbCrLf & App.Serial & vbTab & "device" & vbCrLf & vbCrLf, m.resultArea.Text)
         Try
-            Type(m.commandText, "adb shell getprop ro.product.model")
+            App.Type(m.commandText, "adb shell getprop ro.product.model")
             Enter()
             Assert.EndsWith("[SED]:" & vbCrLf & "adb shell getprop ro.product.model" & vbCrLf & "[RTN]:" & vbCrLf & "Pixel 7" & vbCrLf & vbCrLf, m.resultArea.Text)
             Assert.Equal("adb shell getprop ro.product.model", m.commandText.Text)
 
-            Type(m.commandText, "adb shell pm uninstall -k --user 0 com.android.chrome")
+            App.Type(m.commandText, "adb shell pm uninstall -k --user 0 com.android.chrome")
             Dim mark = App.Mark()
             Assert.Equal({"警告: 强制卸载系统软件可导致无法开机！"}, Enter("OK"))
             Assert.DoesNotContain(App.Sent(mark), Function(line) line.Contains("uninstall"))
@@ -525,7 +515,7 @@ Public Class DisplayToSettings
             Assert.Equal("0", App.Package("com.android.chrome")("installed"))
             Assert.EndsWith("[RTN]:" & vbCrLf & "Success" & vbCrLf & vbCrLf, m.resultArea.Text)
         Finally
-            Type(m.commandText, "")
+            App.Type(m.commandText, "")
         End Try
     End Sub
 
@@ -540,7 +530,7 @@ Public Class DisplayToSettings
                        m.ClearInput.Checked = True
                        m.ClearOutput.Checked = True
                    End Sub)
-            Type(m.RePathOnPhone, "/sdcard/Music/")
+            App.Type(m.RePathOnPhone, "/sdcard/Music/")
             App.Click(m.SavaPath)
             App.UI(Sub() m.DSPI.SelectedItem = "电池管理")
             App.Click(m.SaveDefPage)
@@ -552,7 +542,7 @@ Public Class DisplayToSettings
 
             App.Tab(7)
             WaitForDevices()
-            Type(m.commandText, "adb shell getprop ro.product.brand")
+            App.Type(m.commandText, "adb shell getprop ro.product.brand")
             Enter()
             Assert.Equal("[SED]:" & vbCrLf & "adb shell getprop ro.product.brand" & vbCrLf & "[RTN]:" & vbCrLf & "Google" & vbCrLf & vbCrLf, m.resultArea.Text)
             Assert.Equal("", m.commandText.Text)
@@ -567,15 +557,15 @@ Public Class DisplayToSettings
             App.UI(Sub() m.PushToPc.Checked = False)
             Assert.False(m.PushToPcDel.Checked Or m.PushToPcDel.Enabled Or s.PushToPc Or s.PushToPcDel)
 
-            Type(m.FreshSpeedText, "2000")
+            App.Type(m.FreshSpeedText, "2000")
             App.Click(m.FreshSpeedBtn)
             Assert.Contains("已设置刷新时间2000ms", App.Snacks)
-            Type(m.FreshSpeedText, "500")
+            App.Type(m.FreshSpeedText, "500")
             Assert.Equal({"警告: 刷新率太高会增加额外CPU负载，影响结果准确性"}, App.Click(m.FreshSpeedBtn, "Cancel"))
             Assert.Equal("", m.FreshSpeedText.Text)
             s.Reload()
             Assert.Equal(2000, s.freshCpuSpeed)
-            Type(m.FreshSpeedText, "500")
+            App.Type(m.FreshSpeedText, "500")
             App.Click(m.FreshSpeedBtn, "OK")
             s.Reload()
             Assert.Equal(500, s.freshCpuSpeed)
@@ -643,7 +633,7 @@ Public Class DisplayToSettings
         App.Tab(9)
         Dim lines = Printed(Sub()
                                 For Each link In links
-                                    Raise(link.Item1, "Click", EventArgs.Empty)
+                                    App.Raise(link.Item1, "Click", EventArgs.Empty)
                                 Next
                             End Sub)
         Assert.Equal(links.Select(Function(l) "ShellExecuteA: open " & l.Item2), lines)
@@ -703,17 +693,17 @@ Public Class DisplayToSettings
         WaitForDevices()
         Dim shown = m.resultArea.Text, mark = App.Mark()
         Try
-            Type(m.commandText, "adb shell")
+            App.Type(m.commandText, "adb shell")
             Assert.Equal({"ERROR: shell后的命令为空！"}, Enter("OK"))
             Assert.Equal(shown, m.resultArea.Text)
-            Type(m.commandText, "echo 你好")
+            App.Type(m.commandText, "echo 你好")
             Assert.Equal({"ERROR: 非ADB命令！"}, Enter("OK"))
             Assert.Equal("", m.commandText.Text)
             Assert.DoesNotContain("你好", m.resultArea.Text)
 
             App.Tab(4)
             mark = App.Mark()
-            Type(m.BatVol, "-273.16")
+            App.Type(m.BatVol, "-273.16")
             Assert.Equal({"二次确认: 修改电池温度为 -273.16℃ ?", "?????: 开尔文的棺材板压不住了！"}, App.Click(m.ChangeBatVol, "OK", "OK"))
             Assert.DoesNotContain(App.Sent(mark), Function(l) l.Contains("battery set"))
             Assert.Empty(BatterySet())
@@ -721,7 +711,7 @@ Public Class DisplayToSettings
             File.WriteAllText(mine, "rem mine")
             App.Tab(6)
             Dim form = Opened(Of newScriptFile2Gen)(m.NewScript)
-            Type(form.TextBox1, "rules")
+            App.Type(form.TextBox1, "rules")
             App.Click(form.CreateNew)
             Assert.Equal({"文件已存在！"}, App.Snacks)
             Assert.Equal("rem mine", File.ReadAllText(mine))
@@ -729,8 +719,8 @@ Public Class DisplayToSettings
         Finally
             CloseAll(Of newScriptFile2Gen)()
             File.Delete(mine)
-            Type(m.commandText, "")
-            Type(m.BatVol, "")
+            App.Type(m.commandText, "")
+            App.Type(m.BatVol, "")
         End Try
     End Sub
 End Class

@@ -9,10 +9,6 @@ Public Class HomeAndApps
         App.ResetPhone()
     End Sub
 
-    Shared Sub Type(box As Control, text As String)
-        App.UI(Sub() box.Text = text)
-    End Sub
-
     ' The serials listed in ConnDevice, as the user reads them.
     Shared Function Serials() As String
         Return String.Join("|", App.Main.ConnDevice.Items.Cast(Of String).Select(Function(serial) serial.Trim))
@@ -180,7 +176,7 @@ Public Class HomeAndApps
         Dim form = App.Main, launcher = App.Key("device.txt", "launcher")
         Dim logged = If(File.Exists(History), File.ReadAllText(History).Length, 0)
         App.Tab(1)
-        Type(form.pkg, Bili)
+        App.Type(form.pkg, Bili)
         App.Click(form.BanPkg, "OK")
         Assert.Equal("0", App.Package(Bili)("enabled"))
         App.Click(form.EnablePkg)
@@ -192,13 +188,13 @@ Public Class HomeAndApps
         Dim mark = App.Mark()
         App.Click(form.WipeApk, "OK")
         Assert.Contains("adb -s 7e2b4c19 shell pm clear " & Bili, App.Sent(mark))
-        Type(form.pkg, "org.mozilla.firefox")
+        App.Type(form.pkg, "org.mozilla.firefox")
         App.Click(form.KeepDataApk, "OK")
         Assert.Null(App.Package("org.mozilla.firefox"))
-        Type(form.pkg, "com.tencent.mm")
+        App.Type(form.pkg, "com.tencent.mm")
         Assert.Single(App.Click(form.UniApk, "OK"))
         Assert.Null(App.Package("com.tencent.mm"))
-        Type(form.pkg, "com.android.chrome")
+        App.Type(form.pkg, "com.android.chrome")
         Dim asked = App.Click(form.UniApk, "OK", "OK", "OK", "Cancel")
         Assert.Equal({"二次确认", "检测到 com.android.chrome 为系统软件！", "警告！", "最后一次警告！"}, asked.Select(Function(dialog) Split(dialog, ":")(0)))
         Assert.Equal("0", App.Package("com.android.chrome")("installed"))
@@ -216,13 +212,13 @@ Public Class HomeAndApps
         Dim apk = Path.Combine(Application.StartupPath, "ApkExt", Bili & ".apk")
         File.Delete(apk)
         App.Tab(1)
-        Type(App.Main.pkg, Bili)
+        App.Type(App.Main.pkg, Bili)
         Assert.Equal({"完成: 已保存 tv.danmaku.bili.apk 到ApkExt目录下。"}, App.Click(App.Main.ExtApk, "OK"))
         Assert.Contains("package=" & Bili, File.ReadAllText(apk))
         App.WaitFor("提取安装包", Function() App.Main.ExtApk.Text)
 
         App.SetPackage("com.android.chrome", "installed", "0")
-        Type(App.Main.pkg, "com.android.chrome")
+        App.Type(App.Main.pkg, "com.android.chrome")
         Assert.Equal({"完成: 已重新安装系统软件 com.android.chrome"}, App.Mouse(App.Main.ExtApk, "MouseWheel", MouseButtons.None, "OK"))
         Assert.Equal("1", App.Package("com.android.chrome")("installed"))
     End Sub
@@ -230,7 +226,7 @@ Public Class HomeAndApps
     <Fact>
     Public Sub Job11_AppInfoShowsVersionsSdkLevelsAndAbi()
         App.Tab(1)
-        Type(App.Main.pkg, Bili)
+        App.Type(App.Main.pkg, Bili)
         App.Click(App.Main.InfoApk)
         Dim box = App.Forms.OfType(Of LongMsgBox).Single
         Try
@@ -244,7 +240,7 @@ Public Class HomeAndApps
     Public Sub Job12_BlockAndAllowUninstallByApiLevelForThirdPartyApps()
         Dim form = App.Main
         App.Tab(1)
-        Type(form.pkg, Bili)
+        App.Type(form.pkg, Bili)
         Dim mark = App.Mark()
         Assert.Equal({"状态: tv.danmaku.bili 当前可卸载，是否禁止卸载？"}, App.Click(form.PhbUniApk, "OK"))
         Assert.Equal("1", App.Package(Bili)("blocked"))
@@ -259,7 +255,7 @@ Public Class HomeAndApps
 
         App.SetKey("props.txt", "ro.build.version.sdk", "24")
         Assert.Equal({"ERROR: 本功能不支持安卓7.1.2以下的系统"}, App.Click(form.PhbUniApk, "OK"))
-        Type(form.pkg, "com.android.chrome")
+        App.Type(form.pkg, "com.android.chrome")
         Assert.Equal({"ERROR: 本功能仅适用于第三方软件！"}, App.Click(form.PhbUniApk, "OK"))
         Assert.Equal("0", App.Package("com.android.chrome")("blocked"))
     End Sub
@@ -292,7 +288,7 @@ Public Class HomeAndApps
         File.WriteAllText(Path.Combine(folder, "b.txt"), "beta")
         App.Tab(8)
         Try
-            Type(App.Main.RePathOnPhone, "/sdcard/Download/")
+            App.Type(App.Main.RePathOnPhone, "/sdcard/Download/")
             App.Click(App.Main.SavaPath)
             App.Pick(Path.Combine(folder, "a.txt"), Path.Combine(folder, "b.txt"), Path.Combine(folder, "gone.txt"))
             Assert.Equal({"本次发送 3 个文件: 成功 2 个，失败 1 个"}, App.UI(Sub() Call New Threading.Thread(AddressOf App.Main.SendFile).Start(), "OK"))
@@ -353,7 +349,7 @@ Public Class HomeAndApps
     Public Sub Rules_RefusalsOfAMissingPackage()
         Dim form = App.Main
         App.Tab(1)
-        Type(form.pkg, "com.example.missing")
+        App.Type(form.pkg, "com.example.missing")
         Dim mark = App.Mark()
         For Each button In {form.EnablePkg, form.BanPkg, form.WipeApk, form.KeepDataApk, form.OpenApk, form.FCApk, form.ExtApk, form.InfoApk, form.PhbUniApk}
             Assert.Equal({"ERROR: com.example.missing不存在，请检查包名！"}, App.Click(button, "OK"))

@@ -43,9 +43,16 @@ Public NotInheritable Class App
     Public Shared ReadOnly Snacks As New List(Of String)
     Public Shared ReadOnly Errors As New List(Of String)
     Shared ReadOnly Handled As New HashSet(Of Form)
+    ' The program's folders beside it, copied before the start and put back by App.Stop.
+    Shared ReadOnly WorkFolders As String() = {"Log", "ApkExt", "Screenshots", "Script"}
+    Shared Kept As String
 
     Public Shared Sub Start()
         If Main IsNot Nothing Then Return
+        Kept = Temp("kept")
+        For Each folder In WorkFolders
+            FileIO.FileSystem.CopyDirectory(Path.Combine(Application.StartupPath, folder), Path.Combine(Kept, folder))
+        Next
         State = Temp("phone")
         Environment.SetEnvironmentVariable("ADB_STANDIN_STATE", State)
         Environment.CurrentDirectory = Application.StartupPath
@@ -77,9 +84,15 @@ Public NotInheritable Class App
         Started("brand") = Main.brandlabel.Text
     End Sub
 
-    ' Leaves the program on a tab whose handler starts no polling thread, so the run can end.
+    ' Leaves the program on a tab whose handler starts no polling thread, so the run can end, and
+    ' its folders as the run found them.
     Public Shared Sub [Stop]()
-        If Main IsNot Nothing Then Tab(9)
+        If Main Is Nothing Then Return
+        Tab(9)
+        For Each folder In WorkFolders
+            Directory.Delete(Path.Combine(Application.StartupPath, folder), True)
+            FileIO.FileSystem.MoveDirectory(Path.Combine(Kept, folder), Path.Combine(Application.StartupPath, folder))
+        Next
     End Sub
 
     Public Shared Function UI(action As Action, ParamArray answers() As Object) As List(Of String)

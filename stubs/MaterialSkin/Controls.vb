@@ -82,13 +82,12 @@ Namespace MaterialSkin.Controls
     End Class
 
     Public Class MaterialMultiLineTextBox
-        Inherits TextBox
+        Inherits RichTextBox
         Public Property Depth As Integer
         Public Property MouseState As MouseState
 
         Public Sub New()
-            Multiline = True
-            ScrollBars = ScrollBars.Vertical
+            ScrollBars = RichTextBoxScrollBars.Vertical
         End Sub
     End Class
 
@@ -140,10 +139,10 @@ Namespace MaterialSkin.Controls
 
         Public Property Hint As String = ""
 
-        ' Draws each item's text, and the hint in grey while no item is chosen.
+        ' Draws each item's text, and the hint in grey while no item, or a blank one, is chosen.
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             e.DrawBackground()
-            If e.Index >= 0 Then
+            If e.Index >= 0 AndAlso GetItemText(Items(e.Index)).Trim <> "" Then
                 TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
             Else
                 TextRenderer.DrawText(e.Graphics, Hint, e.Font, e.Bounds, Color.Gray, TextFormatFlags.VerticalCenter)

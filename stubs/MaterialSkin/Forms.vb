@@ -114,9 +114,10 @@ Namespace MaterialSkin.Controls
             Timer.Start()
         End Sub
 
+        ' Disposed rather than closed: Mono ignores Close() while a modal dialog's loop runs.
         Private Sub Expire(sender As Object, e As EventArgs) Handles Timer.Tick
             Timer.Stop()
-            Close()
+            Dispose()
         End Sub
     End Class
 

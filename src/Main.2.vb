@@ -311,7 +311,7 @@ Partial Public Class Main
                 SAR.Enabled = False
                 BatScript.Text = "未选择脚本"
             Case 7
-                runCmd.CheckConnection(Me)
+                If Not runCmd.SC("fastboot devices").Contains("fastboot") Then runCmd.CheckConnection(Me)
                 resultArea.Text = ""
                 Dim t8 As New Thread(AddressOf SetADBPara)
                 t8.Start()

@@ -467,7 +467,7 @@ Partial Public Class Main
     End Sub
     Public Sub RunLABADB()
         Dim ipa As String = Replace(Replace(Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet"), "/")(0), "inet ", ""), " ", "")
-        If runCmd.SC("adb tcpip 5555").Contains("restarting") Then
+        If runCmd.SC("adb -s " & ConnDevice.Text & " tcpip 5555").Contains("restarting") Then
             If runCmd.SC("adb connect " & ipa).Contains("connected") Then
                 runCmd.Msgbox2(Me, "连接成功！", "请在列表内选择网络设备，连接后即可断开数据线！", "确定", False, "确定")
                 RefreshDevices.PerformClick()

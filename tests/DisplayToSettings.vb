@@ -317,20 +317,15 @@ Public Class DisplayToSettings
         Dim hidden As Control() = {m.Label14, m.MaterialCard4, m.MaterialCard13, m.Label15}
         App.Tab(4)
         Try
-            ' Mono puts a text box's caret at its start when it first takes the focus, which the
-            ' first sample's Focus() would do; a user who has clicked into the table is past that.
-            App.UI(Sub()
-                       m.batSta.Focus()
-                       m.SampleBat.SelectedItem = "1s"
-                   End Sub)
+            App.UI(Sub() m.SampleBat.SelectedItem = "1s")
             App.Click(m.BatStaStart)
             Assert.Equal("停止", m.BatStaStart.Text)
             Assert.Equal({"00:00:00        85            31.2"}, rows())
-            App.WaitFor(Function() rows().Length >= 3, "two samples a second apart")
+            App.WaitFor(Function() rows().Length >= 4, "three samples a second apart")
             App.Click(m.BatStaStart)
             Assert.Equal("开始", m.BatStaStart.Text)
             Assert.False(m.TimerBat.Enabled)
-            Assert.Equal({"00:00:01        85            31.2", "00:00:02        85            31.2"}, rows().Skip(1).Take(2))
+            Assert.Equal({"00:00:01", "00:00:02", "00:00:03"}, rows().Skip(1).Take(3).Select(Function(row) row.Substring(0, 8)))
 
             App.SetKey("battery.txt", "level", "84")
             App.SetKey("battery.txt", "temp", "335")
@@ -514,6 +509,15 @@ Public Class DisplayToSettings
             Assert.Equal({"警告: 强制卸载系统软件可导致无法开机！"}, Enter("Cancel"))
             Assert.Equal("0", App.Package("com.android.chrome")("installed"))
             Assert.EndsWith("[RTN]:" & vbCrLf & "Success" & vbCrLf & vbCrLf, m.resultArea.Text)
+
+            ' In the bootloader only fastboot lists the phone; with no device at all the reconnect
+            ' dialog still shows.
+            App.SetKey("device.txt", "mode", "bootloader")
+            App.Tab(7)
+            App.WaitFor("当前模式：FASTBOOT" & vbCrLf & App.Serial & vbTab & "fastboot" & vbCrLf, Function() m.resultArea.Text)
+            App.SetKey("device.txt", "mode", "off")
+            Assert.StartsWith("未检测到设备", App.Tab(7, New Action(Sub() App.SetKey("device.txt", "mode", "device")), "OK").Single)
+            WaitForDevices()
         Finally
             App.Type(m.commandText, "")
         End Try

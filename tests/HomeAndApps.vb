@@ -148,6 +148,16 @@ Public Class HomeAndApps
         Assert.Equal("网络调试", App.Main.LANDebug.Text)
         App.UI(Sub() App.Main.ConnDevice.SelectedIndex = 1)
         Assert.Equal("断开", App.Main.LANDebug.Text)
+
+        ' With a second phone plugged in, the chosen one is switched to tcpip and reached.
+        Dim second = App.Phone("R58N91ABCD")
+        App.AddPhone("R58N91ABCD", "SM-A536B")
+        App.SetKey("device.txt", "wlan", "127.0.0.2", second)
+        App.SetKey("device.txt", "tcp", "", second)
+        App.Click(App.Main.RefreshDevices)
+        App.UI(Sub() App.Main.ConnDevice.SelectedIndex = App.Main.ConnDevice.Items.Cast(Of String).ToList.FindIndex(Function(serial) serial.Trim = "R58N91ABCD"))
+        Assert.StartsWith("连接成功！", App.Click(App.Main.LANDebug, "OK").Single)
+        Assert.Equal("127.0.0.2:5555", App.Key("device.txt", "tcp", second))
     End Sub
 
     <Fact>
@@ -286,8 +296,22 @@ Public Class HomeAndApps
         Dim folder = App.Temp("files")
         File.WriteAllText(Path.Combine(folder, "a.txt"), "alpha")
         File.WriteAllText(Path.Combine(folder, "b.txt"), "beta")
-        App.Tab(8)
+        Dim s = My.MySettings.Default
+        Dim config = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).Single
+        Dim kept = File.ReadAllText(config)
         Try
+            ' As at a first start: nothing saved until the first device read saves the settings.
+            File.Delete(config)
+            s.Reload()
+            App.Tab(0)
+            App.WaitFor(Function() File.Exists(config), "the first save of the settings")
+            s.Reload()
+            App.Tab(8)
+            Assert.Equal("/sdcard/", App.Main.RePathOnPhone.Text)
+            App.Pick(Path.Combine(folder, "a.txt"))
+            Assert.Equal({"本次发送 1 个文件: 成功 1 个，失败 0 个"}, App.UI(Sub() Call New Threading.Thread(AddressOf App.Main.SendFile).Start(), "OK"))
+            Assert.Equal("alpha", File.ReadAllText(App.PhoneFile("/sdcard/a.txt")))
+
             App.Type(App.Main.RePathOnPhone, "/sdcard/Download/")
             App.Click(App.Main.SavaPath)
             App.Pick(Path.Combine(folder, "a.txt"), Path.Combine(folder, "b.txt"), Path.Combine(folder, "gone.txt"))
@@ -295,7 +319,8 @@ Public Class HomeAndApps
             Assert.Equal("alpha", File.ReadAllText(App.PhoneFile("/sdcard/Download/a.txt")))
             Assert.Equal("beta", File.ReadAllText(App.PhoneFile("/sdcard/Download/b.txt")))
         Finally
-            My.MySettings.Default.pushFilePath = "/sdcard/"
+            File.WriteAllText(config, kept)
+            s.Reload()
         End Try
     End Sub
 

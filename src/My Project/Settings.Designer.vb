@@ -21,6 +21,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono saves a setting that still holds its default as an empty value, which a String
+        ' setting such as pushFilePath then reads back; each value is set before a save, so the
+        ' default itself is written.
+        Private Sub WriteDefaults(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each value As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")>
         Public Property windowOpc() As Double
             Get

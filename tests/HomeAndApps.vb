@@ -299,6 +299,7 @@ Public Class HomeAndApps
         Dim s = My.MySettings.Default
         Dim config = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).Single
         Dim kept = File.ReadAllText(config)
+        Dim send = Function() App.UI(Sub() Call New Threading.Thread(AddressOf App.Main.SendFile).Start(), "OK")
         Try
             ' As at a first start: nothing saved until the first device read saves the settings.
             File.Delete(config)
@@ -309,13 +310,13 @@ Public Class HomeAndApps
             App.Tab(8)
             Assert.Equal("/sdcard/", App.Main.RePathOnPhone.Text)
             App.Pick(Path.Combine(folder, "a.txt"))
-            Assert.Equal({"本次发送 1 个文件: 成功 1 个，失败 0 个"}, App.UI(Sub() Call New Threading.Thread(AddressOf App.Main.SendFile).Start(), "OK"))
+            Assert.Equal({"本次发送 1 个文件: 成功 1 个，失败 0 个"}, send())
             Assert.Equal("alpha", File.ReadAllText(App.PhoneFile("/sdcard/a.txt")))
 
             App.Type(App.Main.RePathOnPhone, "/sdcard/Download/")
             App.Click(App.Main.SavaPath)
             App.Pick(Path.Combine(folder, "a.txt"), Path.Combine(folder, "b.txt"), Path.Combine(folder, "gone.txt"))
-            Assert.Equal({"本次发送 3 个文件: 成功 2 个，失败 1 个"}, App.UI(Sub() Call New Threading.Thread(AddressOf App.Main.SendFile).Start(), "OK"))
+            Assert.Equal({"本次发送 3 个文件: 成功 2 个，失败 1 个"}, send())
             Assert.Equal("alpha", File.ReadAllText(App.PhoneFile("/sdcard/Download/a.txt")))
             Assert.Equal("beta", File.ReadAllText(App.PhoneFile("/sdcard/Download/b.txt")))
         Finally

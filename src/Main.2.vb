@@ -18,6 +18,12 @@ Partial Public Class Main
 
         ' 在 InitializeComponent() 调用之后添加任何初始化。
     End Sub
+    ''' <summary>
+    ''' Workers set a control's property through this, so the write runs on the window's thread.
+    ''' </summary>
+    Sub SetOnUI(ctl As Object, prop As String, value As Object)
+        Invoke(Sub() CallByName(ctl, prop, CallType.Let, value))
+    End Sub
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim x As Integer = Screen.PrimaryScreen.Bounds.Width
         Dim Y As Integer = Screen.PrimaryScreen.Bounds.Height
@@ -69,6 +75,7 @@ Partial Public Class Main
         ' Setting SelectedIndex to 0 raises no SelectedIndexChanged when the tab is already 0, so
         ' page 0 starts its own fetch here; any other start page loads through the tab handler.
         If defPage = 0 Then
+            CheckForIllegalCrossThreadCalls = False
             t0 = New Thread(AddressOf GetDeviceData)
             t0.Start()
         End If
@@ -109,15 +116,16 @@ Partial Public Class Main
     ''' own label.
     ''' </summary>
     Public Sub GetDeviceData()
+        Dim cpu() As String
         If ConnDevice.Text.Contains(":") Or ConnDevice.Text.Contains("tcp") Then
-            LANDebug.Text = "断开"
+            SetOnUI(LANDebug, "Text", "断开")
         Else
-            LANDebug.Text = "网络调试"
+            SetOnUI(LANDebug, "Text", "网络调试")
         End If
 
-        brandlabel.Text = "品牌：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand")
-        modelLabel.Text = "型号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.model")
-        odmLabel.Text = "代号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.odm.name")
+        SetOnUI(brandlabel, "Text", "品牌：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand"))
+        SetOnUI(modelLabel, "Text", "型号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.model"))
+        SetOnUI(odmLabel, "Text", "代号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.odm.name"))
 
         Try
             ' Int throws on non-numeric output. The catch then shows N/A and leaves over14 with
@@ -130,37 +138,37 @@ Partial Public Class Main
             Else
                 over14 = " "
             End If
-            androidLabel.Text = "系统：Android " & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.release"), vbCrLf, " ") & "(API" & apiNumber & ")"
+            SetOnUI(androidLabel, "Text", "系统：Android " & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.release"), vbCrLf, " ") & "(API" & apiNumber & ")")
         Catch
-            androidLabel.Text = "系统：N/A"
+            SetOnUI(androidLabel, "Text", "系统：N/A")
         End Try
 
         ' An empty read, such as when the file does not exist, shows N/A.
         Dim serial = runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/soc0/serial_number")
         If serial = "" Then
-            serialLabel.Text = "主板id：N/A"
+            SetOnUI(serialLabel, "Text", "主板id：N/A")
         Else
-            serialLabel.Text = "主板id：" & serial
+            SetOnUI(serialLabel, "Text", "主板id：" & serial)
         End If
 
         Try
             cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /proc/cpuinfo | findstr Hardware"), ":")
             ' If no line contains "Hardware", cpu(1) is out of range and the catch shows the
             ' kernel architecture under a different caption.
-            socLabel.Text = "平台：" & cpu(1)
+            SetOnUI(socLabel, "Text", "平台：" & cpu(1))
         Catch
-            socLabel.Text = "系统架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -m"), vbCrLf, "")
+            SetOnUI(socLabel, "Text", "系统架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -m"), vbCrLf, ""))
         End Try
 
-        buildLabel.Text = "编译版本：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.fingerprint"), vbCrLf, " ")
+        SetOnUI(buildLabel, "Text", "编译版本：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.fingerprint"), vbCrLf, " "))
 
         Try
             Dim linux As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -r"), vbCrLf, "")
-            linuxLabel.Text = "内核版本：" & linux
+            SetOnUI(linuxLabel, "Text", "内核版本：" & linux)
         Catch
-            linuxLabel.Text = "内核版本：" & "N/A"
+            SetOnUI(linuxLabel, "Text", "内核版本：" & "N/A")
         End Try
-        archLabel.Text = "CPU架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.cpu.abi"), vbCrLf, "")
+        SetOnUI(archLabel, "Text", "CPU架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.cpu.abi"), vbCrLf, ""))
 
         Try
             If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size").Contains("Override size") Then
@@ -168,31 +176,31 @@ Partial Public Class Main
                 ' after "Override size: " is kept, e.g. "Physical size: 1080x2400 Override size:
                 ' 720x1600" gives "720x1600".
                 Dim reso = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Override size: ")
-                resoLabel.Text = "分辨率：" & reso(1)
+                SetOnUI(resoLabel, "Text", "分辨率：" & reso(1))
             Else
-                resoLabel.Text = "分辨率：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Physical size: ", "")
+                SetOnUI(resoLabel, "Text", "分辨率：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Physical size: ", ""))
             End If
         Catch
-            resoLabel.Text = "分辨率：" & "N/A"
+            SetOnUI(resoLabel, "Text", "分辨率：" & "N/A")
         End Try
         Try
             If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density").Contains("Override density") Then
                 Dim dens = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Override density: ")
-                densLabel.Text = "显示密度：" & dens(1)
+                SetOnUI(densLabel, "Text", "显示密度：" & dens(1))
             Else
-                densLabel.Text = "显示密度：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Physical density: ", "")
+                SetOnUI(densLabel, "Text", "显示密度：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Physical density: ", ""))
             End If
         Catch
-            densLabel.Text = "显示密度：" & "N/A"
+            SetOnUI(densLabel, "Text", "显示密度：" & "N/A")
         End Try
 
         Try
             Dim temp = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /proc/uptime"), " ")
             ' The first field of /proc/uptime is seconds with a fraction; CInt rounds it, e.g.
             ' "12345.67" gives 12346.
-            startuplabel.Text = "已开机：" & runCmd.GetTime(CInt(temp(0)))
+            SetOnUI(startuplabel, "Text", "已开机：" & runCmd.GetTime(CInt(temp(0))))
         Catch
-            startuplabel.Text = "已开机：" & "N/A"
+            SetOnUI(startuplabel, "Text", "已开机：" & "N/A")
         End Try
 
         Try
@@ -214,9 +222,9 @@ Partial Public Class Main
             cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
             ' The temperature is reported in tenths of a degree, e.g. 312 gives 31.2 ℃.
             Dim temper As String = CDbl(cpu(1)) / 10
-            batLabel.Text = "电池信息：" & bat & "%  " & vicct3 & "V  " & temper & "℃"
+            SetOnUI(batLabel, "Text", "电池信息：" & bat & "%  " & vicct3 & "V  " & temper & "℃")
         Catch
-            batLabel.Text = "电池信息：" & "N/A"
+            SetOnUI(batLabel, "Text", "电池信息：" & "N/A")
         End Try
         ' The flag is set at the first device read whatever the brand, before the notice, so a
         ' second read running at the same time does not show it again.
@@ -242,11 +250,13 @@ Partial Public Class Main
         Select Case MaterialTabControl1.SelectedIndex
             Case 0
                 runCmd.CheckConnection(Me)
-                ' Worker threads started below write control text directly, which needs the
-                ' cross-thread check turned off.
+                ' Worker threads started below read control values directly, which needs the
+                ' cross-thread check turned off. A fetch still running is not started twice.
                 CheckForIllegalCrossThreadCalls = False
-                t0 = New Thread(AddressOf GetDeviceData)
-                t0.Start()
+                If t0 Is Nothing OrElse Not t0.IsAlive Then
+                    t0 = New Thread(AddressOf GetDeviceData)
+                    t0.Start()
+                End If
             Case 1
                 runCmd.CheckConnection(Me)
                 Dim t1 As New Thread(AddressOf ReadAct)
@@ -330,11 +340,11 @@ Partial Public Class Main
     ''' </summary>
     Public Sub SetADBPara()
         If runCmd.CurrentMode = "adb" Then
-            resultArea.SelectedText = "当前模式：ADB" & vbCrLf
-            resultArea.SelectedText = runCmd.SC("adb -s " & ConnDevice.Text & " devices")
+            SetOnUI(resultArea, "SelectedText", "当前模式：ADB" & vbCrLf)
+            SetOnUI(resultArea, "SelectedText", runCmd.SC("adb -s " & ConnDevice.Text & " devices"))
         Else
-            resultArea.SelectedText = "当前模式：FASTBOOT" & vbCrLf
-            resultArea.SelectedText = runCmd.SC("fastboot devices")
+            SetOnUI(resultArea, "SelectedText", "当前模式：FASTBOOT" & vbCrLf)
+            SetOnUI(resultArea, "SelectedText", runCmd.SC("fastboot devices"))
         End If
     End Sub
     Public Sub GetFontInfo()
@@ -343,11 +353,11 @@ Partial Public Class Main
             FontSize = runCmd.SC("adb -s " & ConnDevice.Text & " shell settings get system font_scale")
             ' One slider step is 0.04x, e.g. scale 1.0 sets 25. A value outside the slider range
             ' throws and lands in the error message.
-            SysFontSlider.Value = CInt(FontSize / 0.04)
-            FontInfo.Text = "当前倍数：" & FontSize & "x"
-            FontSetInfo.Text = "设定倍数：" & FontSize & "x"
+            SetOnUI(SysFontSlider, "Value", CInt(FontSize / 0.04))
+            SetOnUI(FontInfo, "Text", "当前倍数：" & FontSize & "x")
+            SetOnUI(FontSetInfo, "Text", "设定倍数：" & FontSize & "x")
             ' The timeout is in milliseconds, e.g. 30000 shows as 30 s.
-            LockDuraNow.Text = "当前锁屏时间：" & CDbl(Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell settings get system screen_off_timeout"), vbCrLf, "")) / 1000 & " s"
+            SetOnUI(LockDuraNow, "Text", "当前锁屏时间：" & CDbl(Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell settings get system screen_off_timeout"), vbCrLf, "")) / 1000 & " s")
         Catch
             runCmd.Msgbox2(Me, "ERROR", "无法获取字体大小！", "确定", False, "取消")
         End Try
@@ -357,18 +367,18 @@ Partial Public Class Main
             Dim WinAnmi As Double = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " -s " & ConnDevice.Text & " shell settings get global window_animation_scale"), vbCrLf, "")
             Dim DuraAnmi As Double = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " -s " & ConnDevice.Text & " shell settings get global transition_animation_scale"), vbCrLf, "")
             Dim ProgAnmi As Double = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " -s " & ConnDevice.Text & " shell settings get global animator_duration_scale"), vbCrLf, "")
-            AniSpeedW.Text = "窗口：" & WinAnmi & "x"
-            AniSpeedD.Text = "过渡：" & DuraAnmi & "x"
-            AniSpeedP.Text = "程序：" & ProgAnmi & "x"
+            SetOnUI(AniSpeedW, "Text", "窗口：" & WinAnmi & "x")
+            SetOnUI(AniSpeedD, "Text", "过渡：" & DuraAnmi & "x")
+            SetOnUI(AniSpeedP, "Text", "程序：" & ProgAnmi & "x")
             ' An unset setting reads back as "null", which fails the Double conversion, so all
             ' three labels show "not set".
-            WinAnmiSlider.Value = CInt(WinAnmi / 0.04)
-            DuraAnmiSlider.Value = CInt(DuraAnmi / 0.04)
-            ProgAnmiSlider.Value = CInt(ProgAnmi / 0.04)
+            SetOnUI(WinAnmiSlider, "Value", CInt(WinAnmi / 0.04))
+            SetOnUI(DuraAnmiSlider, "Value", CInt(DuraAnmi / 0.04))
+            SetOnUI(ProgAnmiSlider, "Value", CInt(ProgAnmi / 0.04))
         Catch
-            AniSpeedW.Text = "窗口：未设置"
-            AniSpeedD.Text = "过渡：未设置"
-            AniSpeedP.Text = "程序：未设置"
+            SetOnUI(AniSpeedW, "Text", "窗口：未设置")
+            SetOnUI(AniSpeedD, "Text", "过渡：未设置")
+            SetOnUI(AniSpeedP, "Text", "程序：未设置")
         End Try
     End Sub
     ''' <summary>
@@ -379,10 +389,10 @@ Partial Public Class Main
         Dim index As Integer = 0
         Do
             Thread.Sleep(1000)
-            pkg2.Text = runCmd.GetPkg(True, ConnDevice.Text)
-            act.Text = runCmd.GetPkg(False, ConnDevice.Text)
+            SetOnUI(pkg2, "Text", runCmd.GetPkg(True, ConnDevice.Text))
+            SetOnUI(act, "Text", runCmd.GetPkg(False, ConnDevice.Text))
             If AutoFillPkg.Checked Then
-                pkg.Text = pkg2.Text
+                SetOnUI(pkg, "Text", pkg2.Text)
             End If
             index = 0
             If MaterialTabControl1.SelectedIndex <> 1 Then Exit Do
@@ -395,7 +405,7 @@ Partial Public Class Main
     Public Sub GetBatInfo()
         Dim index As Integer = 0
         Do
-            BatReadInfo.Text = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery")
+            SetOnUI(BatReadInfo, "Text", runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery"))
             index = 0
             If MaterialTabControl1.SelectedIndex <> 4 Then Exit Do
             Thread.Sleep(2000)

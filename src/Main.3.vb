@@ -36,12 +36,10 @@ Partial Public Class Main
             Dim batT As String = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")(1) / 10
 
             ' batT is the temperature in tenths of a degree divided by 10, so 312 shows as 31.2℃.
-            BatSpec.Text = "电量：" & batN & "%  电压：" & batV & "V  温度：" & batT & "℃"
+            SetOnUI(BatSpec, "Text", "电量：" & batN & "%  电压：" & batV & "V  温度：" & batT & "℃")
         Catch
-            ' Any failed command or parse ends here. After the dialog, the End below terminates
-            ' the whole application, not just this reading.
+            ' Any failed command or parse ends here, and only this reading is lost.
             runCmd.Msgbox2(Me, "ERROR", "无法获取电池信息！", "确定", False, "取消")
-            End
         End Try
     End Sub
 
@@ -58,17 +56,17 @@ Partial Public Class Main
 
                 ' Smallest width is width × 160 / dpi, e.g. 1080 × 160 / 440 = 392.7, which rounds
                 ' to 393 when returned as Integer.
-                DensNow.Text = "显示密度(DPI)：" & Replace(_Density(1), vbCrLf, "") & "   最小宽度(dp)：" & GetDensDP(_Density(1), GetReso())
+                SetOnUI(DensNow, "Text", "显示密度(DPI)：" & Replace(_Density(1), vbCrLf, "") & "   最小宽度(dp)：" & GetDensDP(_Density(1), GetReso()))
                 Return _Density(1)
             Else
                 '还未修改DPI
                 Dim _Density As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Physical density: ", "")
 
-                DensNow.Text = "显示密度(DPI)：" & Replace(_Density, vbCrLf, "") & "   最小宽度(dp)：" & GetDensDP(_Density, GetReso())
+                SetOnUI(DensNow, "Text", "显示密度(DPI)：" & Replace(_Density, vbCrLf, "") & "   最小宽度(dp)：" & GetDensDP(_Density, GetReso()))
                 Return _Density
             End If
         Catch
-            DensNow.Text = "显示密度：N/A"
+            SetOnUI(DensNow, "Text", "显示密度：N/A")
         End Try
     End Function
 
@@ -83,17 +81,17 @@ Partial Public Class Main
                 Dim _Reso = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Override size: ")
                 Dim _ResoSplit = Split(_Reso(1), "x")
 
-                ResoNow.Text = "分辨率：" & _Reso(1)
+                SetOnUI(ResoNow, "Text", "分辨率：" & _Reso(1))
                 Return _ResoSplit(0)
             Else '未修改Reso
                 Dim _Reso As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Physical size: ", "")
                 Dim _ResoSplit = Split(_Reso, "x")
 
-                ResoNow.Text = "分辨率：" & _Reso
+                SetOnUI(ResoNow, "Text", "分辨率：" & _Reso)
                 Return _ResoSplit(0)
             End If
         Catch
-            ResoNow.Text = "分辨率：N/A"
+            SetOnUI(ResoNow, "Text", "分辨率：N/A")
         End Try
 
     End Function
@@ -140,7 +138,7 @@ Partial Public Class Main
         OpenFileDialog1.Filter = "Android安装包 | *.apk"
         OpenFileDialog1.RestoreDirectory = False
         InsPkg.Text = "安装中..."
-        ' Lets the worker thread read ConnDevice.Text and write InsPkg.Text. It has to be set
+        ' Lets the worker thread read ConnDevice.Text. It has to be set
         ' before the thread starts.
         Control.CheckForIllegalCrossThreadCalls = False
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -180,10 +178,10 @@ Partial Public Class Main
                 Err += 1
             End If
         Next
-        InsPkg.Text = "安装软件"
+        SetOnUI(InsPkg, "Text", "安装软件")
         If Err = 0 Then
             runCmd.Msgbox2(Me, "本次安装 " & total & " 个软件", "成功 " & Success & " 个，失败 " & Err & " 个", "确定", False, "取消")
-            InsPkg.Text = "安装软件"
+            SetOnUI(InsPkg, "Text", "安装软件")
         Else
             ' The second button, labelled 查看日志, is the one compared against "Cancel".
             If runCmd.Msgbox2(Me, "本次安装 " & total & " 个软件", "成功 " & Success & " 个，失败 " & Err & " 个", "确定", True, "查看日志") = "Cancel" Then
@@ -237,7 +235,7 @@ Partial Public Class Main
                 Process.Start(f)
             End If
         End If
-        SedFile.Text = "发送文件"
+        SetOnUI(SedFile, "Text", "发送文件")
     End Sub
 
     Private Sub BanPkg_Click(sender As Object, e As EventArgs) Handles BanPkg.Click
@@ -286,7 +284,7 @@ Partial Public Class Main
 
     Private Sub UniApk_Click(sender As Object, e As EventArgs) Handles UniApk.Click
         '第三方软件
-        If runCmd.SC("adb -s " & ConnDevice.Text & " shell pm list package -3").Contains(pkg.Text) Then
+        If Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell pm list package -3") & vbLf, vbCr, "").Contains("package:" & pkg.Text & vbLf) Then
             If runCmd.Msgbox2(Me, "二次确认", "卸载 " & pkg.Text & " ?", "确定", True, "取消") = "OK" Then
                 ' Third-party apps use adb's own uninstall. If it fails, no message is shown.
                 If runCmd.SC("adb -s " & ConnDevice.Text & " uninstall " & pkg.Text).Contains("Success") Then
@@ -374,7 +372,7 @@ Partial Public Class Main
                 Process.Start(f)
             End If
         End If
-        ExtApk.Text = "提取安装包"
+        SetOnUI(ExtApk, "Text", "提取安装包")
     End Sub
 
     ''' <summary>

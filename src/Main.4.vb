@@ -357,8 +357,11 @@ Partial Public Class Main
 
     Private Sub ChangeBatVol_Click(sender As Object, e As EventArgs) Handles ChangeBatVol.Click
         Dim temp As Double
-        ' CDbl throws on text that is not a number, and that happens before the confirmation box
-        ' appears.
+        ' Text that is not a number gets a message before the confirmation box appears.
+        If Not IsNumeric(BatVol.Text) Then
+            Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         temp = CDbl(BatVol.Text)
         Dim s = Msgbox2(Me, "二次确认", "修改电池温度为 " & temp & "℃ ?", "确定", True, "取消")
         If s = "OK" Then
@@ -368,7 +371,7 @@ Partial Public Class Main
             Else
                 ' dumpsys battery takes temperature in tenths of a degree Celsius. For example,
                 ' 36.5 is sent as 365.
-                SC("adb -s " & ConnDevice.Text & " shell dumpsys battery set temp " & temp * 10)
+                SC("adb -s " & ConnDevice.Text & " shell dumpsys battery set temp " & CInt(temp * 10))
                 SnackBar(Me, "已修改温度为 " & temp & "℃", 3000)
             End If
         End If

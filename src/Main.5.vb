@@ -27,6 +27,10 @@ Partial Public Class Main
 
     Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
         Dim result As String
+        If Not IsNumeric(LockScrDura.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         result = runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
         Select Case result
             Case "OK"
@@ -265,6 +269,7 @@ Partial Public Class Main
                     Case "OK"
                         commandText.Text = ""
                 End Select
+                Exit Sub
             End If
 
             resultArea.SelectedText = "[SED]:" & vbCrLf & commandText.Text & vbCrLf
@@ -470,7 +475,7 @@ Partial Public Class Main
         If runCmd.SC("adb -s " & ConnDevice.Text & " tcpip 5555").Contains("restarting") Then
             If runCmd.SC("adb connect " & ipa).Contains("connected") Then
                 runCmd.Msgbox2(Me, "连接成功！", "请在列表内选择网络设备，连接后即可断开数据线！", "确定", False, "确定")
-                RefreshDevices.PerformClick()
+                Invoke(Sub() RefreshDevices.PerformClick())
             Else
                 runCmd.Msgbox2(Me, "连接失败！", "手机与电脑必须处于同一局域网，请检查网络设置！", "确定", False, "确定")
             End If

@@ -28,11 +28,11 @@ aa:
                 ' Turns kHz into MHz and subtracts one. For example, 1804800 kHz gives 1804.8,
                 ' CInt rounds that to 1805, and 1804 is shown. A core with no value throws here,
                 ' and its label is hidden.
-                MaterialCard3.Controls("cpu" & CStr(i) & "Data").Text = "CPU " & i & ": " & CInt(cpu(i) / 1000) - 1
-                MaterialCard3.Controls("cpu" & CStr(i) & "Data").Visible = True
+                SetOnUI(MaterialCard3.Controls("cpu" & CStr(i) & "Data"), "Text", "CPU " & i & ": " & CInt(cpu(i) / 1000) - 1)
+                SetOnUI(MaterialCard3.Controls("cpu" & CStr(i) & "Data"), "Visible", True)
             Catch
-                MaterialCard3.Controls("cpu" & CStr(i) & "Data").Visible = False
-                buildLabel.Width = 725
+                SetOnUI(MaterialCard3.Controls("cpu" & CStr(i) & "Data"), "Visible", False)
+                SetOnUI(buildLabel, "Width", 725)
             End Try
         Next
         GoTo aa
@@ -41,6 +41,10 @@ aa:
     Private Sub FreshSpeedbtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
 
         ' The text is compared as a number. Rates faster than 1000 ms need confirmation first.
+        If Not IsNumeric(FreshSpeedText.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         If FreshSpeedText.Text < 1000 Then
             If runCmd.Msgbox2(Me, "警告", "刷新率太高会增加额外CPU负载，影响结果准确性", "继续设置", True, "放弃") = "Cancel" Then
 
@@ -86,6 +90,7 @@ aa:
         Else
             opa = Math.Round(opa + 0.1, 1)
             Me.Opacity = opa
+            ChangeOpaMinus.Enabled = True
 
         End If
         ' The setting is saved on every click, including the one that clamps.
@@ -103,6 +108,7 @@ aa:
         Else
             opa = Math.Round(opa - 0.1, 1)
             Me.Opacity = opa
+            ChangeOpaPlus.Enabled = True
 
         End If
         My.Settings.windowOpc = opa
@@ -172,14 +178,18 @@ aa:
             ' The findstr pattern contains a space, so findstr matches lines that have either
             ' word. The level line comes before the temperature line.
             batInfo = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr " & Chr(34) & "temperature: level:" & Chr(34))
-            ' Arr(0) holds the level text and Arr(1) holds the temperature.
-            Arr = Split(batInfo, "temperature:")
-            Dim batLevel As String = Replace(Arr(0), "level:", "")
-            ' dumpsys reports tenths of a degree, so 312 becomes 31.2.
-            Dim batTemp As Double = Arr(1) / 10
-            batTemp = Math.Round(batTemp, 2)
-            ' Writes the 00:00:00 row right away, so the first timer tick adds the next row.
-            batSta.SelectedText = "00:00:00        " & CType(CInt(batLevel), String) & "            " & batTemp & vbCrLf
+            Try
+                ' Arr(0) holds the level text and Arr(1) holds the temperature.
+                Arr = Split(batInfo, "temperature:")
+                Dim batLevel As String = Replace(Arr(0), "level:", "")
+                ' dumpsys reports tenths of a degree, so 312 becomes 31.2.
+                Dim batTemp As Double = Arr(1) / 10
+                batTemp = Math.Round(batTemp, 2)
+                ' Writes the 00:00:00 row right away, so the first timer tick adds the next row.
+                batSta.SelectedText = "00:00:00        " & CType(CInt(batLevel), String) & "            " & batTemp & vbCrLf
+            Catch
+                batSta.SelectedText = "00:00:00      设备已断开  " & vbCrLf
+            End Try
 
             Exit Sub
 
@@ -191,7 +201,7 @@ aa:
 
     End Sub
     Private Sub ConnDevice_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ConnDevice.SelectedIndexChanged
-        ' This is a shared setting. It lets GetDeviceData update controls from its worker thread
+        ' This is a shared setting. It lets GetDeviceData read controls from its worker thread
         ' without the cross-thread exception.
         Control.CheckForIllegalCrossThreadCalls = False '失效线程
         t = New Threading.Thread(AddressOf GetDeviceData)
@@ -286,7 +296,8 @@ aa:
         Dim batPath As String
         ' Scripts are read only from the Script folder under the startup path.
         batPath = Application.StartupPath & "\Script" & "\" & FileBat.FileName
-        ' If the read fails, the editor and the simulate buttons are left as they were.
+        ' If the read fails, the editor and the simulate buttons are left as they were, but the
+        ' previous script can no longer be saved under the new name.
         Try
             BatScript.Text = File.ReadAllText(batPath)
             BatScript.Enabled = True
@@ -307,6 +318,7 @@ aa:
             BatScript.Focus()
 
         Catch
+            SAR.Enabled = False
         End Try
 
     End Sub

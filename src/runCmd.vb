@@ -35,7 +35,7 @@ Module runCmd
     End Function
 
     Public Sub JumpWeb(url As String)
-        ShellExecute(0&, "open", url, 1, 1, 0&)
+        ShellExecute(0&, "open", url, "", "", 1&)
     End Sub
     Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
 
@@ -82,6 +82,8 @@ Module runCmd
     End Function
 
     Public Function Msgbox2(form As Form, title As String, content As String, Optional okBtn As String = "确定", Optional cancel As Boolean = False, Optional noBtn As String = "取消") As String
+        ' A worker's dialog is shown on the window's own thread.
+        If form.InvokeRequired Then Return form.Invoke(Function() Msgbox2(form, title, content, okBtn, cancel, noBtn))
         Dim msg = New MaterialSkin.Controls.MaterialDialog(form, title, content, okBtn, cancel, noBtn)
         ' Returns the DialogResult name, so callers compare against "OK".
         Msgbox2 = msg.ShowDialog(form).ToString

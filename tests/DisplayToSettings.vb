@@ -640,7 +640,7 @@ Public Class DisplayToSettings
                                     App.Raise(link.Item1, "Click", EventArgs.Empty)
                                 Next
                             End Sub)
-        Assert.Equal(links.Select(Function(l) "ShellExecuteA: open " & l.Item2), lines)
+        Assert.Equal(links.Select(Function(l) "ShellExecuteA: open " & l.Item2 & " """" """" 1"), lines)
     End Sub
 
     <Fact>

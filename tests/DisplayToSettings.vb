@@ -339,6 +339,14 @@ Public Class DisplayToSettings
             Assert.Equal("开始", m.BatStaStart.Text)
             Assert.False(m.TimerBat.Enabled)
 
+            ' Started while the phone does not answer, the first row says so.
+            App.SetKey("device.txt", "usb", "0")
+            App.Click(m.BatStaStart)
+            App.SetKey("device.txt", "usb", "1")
+            Assert.Equal("00:00:00      设备已断开  ", rows()(0))
+            App.Click(m.BatStaStart)
+            Assert.False(m.TimerBat.Enabled)
+
             App.Raise(m.Label36, "Click", EventArgs.Empty)
             App.UI(Sub() Application.DoEvents())
             Assert.Equal(450, m.Width)
@@ -604,6 +612,9 @@ Public Class DisplayToSettings
             s.Reload()
             Assert.Equal(1, s.windowOpc, 2)
             Assert.All(seen, Sub(opacity) Assert.InRange(opacity, 0.3 - 0.000001, 1.000001))
+            Assert.True(m.ChangeOpaMinus.Enabled)
+            App.Click(m.ChangeOpaMinus)
+            Assert.True(m.ChangeOpaPlus.Enabled)
         Finally
             App.UI(Sub()
                        m.AllowDg.Checked = False
@@ -685,13 +696,16 @@ Public Class DisplayToSettings
         Assert.DoesNotContain("Max charging voltage", App.Adb(App.State, "shell dumpsys battery"))
         App.UI(Sub() m.GetBatSpecInfo())
         Assert.Equal("电量：7%  电压：3.402V  温度：-4.5℃", m.BatSpec.Text)
+        App.SetKey("battery.txt", "level", "unknown")
+        Assert.Equal({"ERROR: 无法获取电池信息！"}, App.UI(Sub() m.GetBatSpecInfo(), "OK"))
+        App.SetKey("battery.txt", "level", "7")
         App.UI(Sub() m.batLabel.Text = "")
         App.Tab(0)
         App.WaitFor("电池信息：7%  3.402V  -4.5℃", Function() m.batLabel.Text)
     End Sub
 
     <Fact>
-    Public Sub Rules_RefusalsOfTheTerminalTheTemperatureAndAnExistingScriptName()
+    Public Sub Rules_RefusalsOfTheTerminalNonNumbersTheTemperatureAndAnExistingScriptName()
         Dim m = App.Main, mine = Path.Combine(Scripts, "rules.bat")
         App.Tab(7)
         WaitForDevices()
@@ -711,6 +725,15 @@ Public Class DisplayToSettings
             Assert.Equal({"二次确认: 修改电池温度为 -273.16℃ ?", "?????: 开尔文的棺材板压不住了！"}, App.Click(m.ChangeBatVol, "OK", "OK"))
             Assert.DoesNotContain(App.Sent(mark), Function(l) l.Contains("battery set"))
             Assert.Empty(BatterySet())
+            App.Type(m.BatVol, "")
+            Assert.Equal({"ERROR: 请输入数字！"}, App.Click(m.ChangeBatVol, "OK"))
+            App.Tab(5)
+            App.Type(m.LockScrDura, "1分钟")
+            Assert.Equal({"ERROR: 请输入数字！"}, App.Click(m.AutoLockScreen, "OK"))
+            App.Tab(8)
+            App.Type(m.FreshSpeedText, "500")
+            App.Click(m.FreshSpeedBtn, "Cancel")
+            Assert.Equal({"ERROR: 请输入数字！"}, App.Click(m.FreshSpeedBtn, "OK"))
 
             File.WriteAllText(mine, "rem mine")
             App.Tab(6)
@@ -725,6 +748,8 @@ Public Class DisplayToSettings
             File.Delete(mine)
             App.Type(m.commandText, "")
             App.Type(m.BatVol, "")
+            App.Type(m.LockScrDura, "")
+            App.Type(m.FreshSpeedText, "1500")
         End Try
     End Sub
 End Class

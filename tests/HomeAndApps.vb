@@ -84,13 +84,19 @@ Public Class HomeAndApps
         App.SetKey("battery.txt", "voltage", "3987")
         App.SetKey("battery.txt", "temp", "287")
         File.WriteAllText(App.PhoneFile("/proc/uptime"), "90061.40 180000.00" & vbLf)
+        Dim form = App.Main, onWorker As New List(Of Boolean), mark = App.Mark()
+        Dim written As EventHandler = Sub() onWorker.Add(form.InvokeRequired)
+        AddHandler form.brandlabel.TextChanged, written
         App.Tab(0)
-        Dim form = App.Main
+        App.Tab(0)
         App.WaitFor("品牌：OnePlus|型号：CPH2449|代号：salami|系统：Android 14 (API34)|主板id：2471835620|平台： GS201|" &
                     "编译版本：OnePlus/CPH2449/OP594DL1:14/UKQ1.230924.001/R.1:user/release-keys|内核版本：5.10.157-android13-4-00001-g2b5c1a7d3e4f|" &
                     "CPU架构：arm64-v8a|分辨率：720x1600|显示密度：480|已开机：1天1时1分|电池信息：64%  3.987V  28.7℃",
                     Function() String.Join("|", {form.brandlabel, form.modelLabel, form.odmLabel, form.androidLabel, form.serialLabel, form.socLabel, form.buildLabel, form.linuxLabel,
                                                  form.archLabel, form.resoLabel, form.densLabel, form.startuplabel, form.batLabel}.Select(Function(label) label.Text.Trim)))
+        RemoveHandler form.brandlabel.TextChanged, written
+        Assert.Equal({False}, onWorker.Distinct)
+        Assert.Single(App.Sent(mark), Function(line) line.Contains("getprop ro.product.brand"))
         Assert.Equal(App.Serial, Serials())
     End Sub
 
@@ -140,11 +146,16 @@ Public Class HomeAndApps
     <Fact>
     Public Sub Job07_NetworkDebuggingConnectsOverTcpip()
         App.Tab(0)
+        Dim onWorker As New List(Of Boolean)
+        Dim listed As EventHandler = Sub() onWorker.Add(App.Main.InvokeRequired)
+        AddHandler App.Main.ConnDevice.DataSourceChanged, listed
         Dim said = App.Click(App.Main.LANDebug, "OK")
         Assert.StartsWith("连接成功！", said.Single)
         Assert.Equal("5555", App.Key("device.txt", "tcpip"))
         Assert.Equal("127.0.0.1:5555", App.Key("device.txt", "tcp"))
         App.WaitFor(App.Serial & "|127.0.0.1:5555", AddressOf Serials)
+        RemoveHandler App.Main.ConnDevice.DataSourceChanged, listed
+        Assert.Equal({False}, onWorker.Distinct)
         Assert.Equal("网络调试", App.Main.LANDebug.Text)
         App.UI(Sub() App.Main.ConnDevice.SelectedIndex = 1)
         Assert.Equal("断开", App.Main.LANDebug.Text)

@@ -5,7 +5,7 @@ cd "$(dirname "$0")/.."
 dotnet build tests/tests.vbproj -nologo -v q || exit 1
 export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all
 cd out
-# Mono's WinForms can die of a signal when the program writes controls from its worker threads;
+# Mono's WinForms can die of a signal when the program touches controls from its worker threads;
 # a run that ends so is run once more. A failed test is never run again.
 for try in 1 2; do
   rm -f results.xml
@@ -14,5 +14,7 @@ for try in 1 2; do
   [ "$rc" -lt 128 ] && break
   echo "test run ended by signal $((rc - 128))"
 done
+# A run that the program ends (End) writes no results and fails.
+[ -f results.xml ] || { echo "no test results"; exit 1; }
 grep -o 'passed="[0-9]*" failed="[0-9]*"' results.xml | head -1 | sed -E 's/passed="([0-9]+)" failed="([0-9]+)"/\1 passed, \2 failed/'
 exit $rc

@@ -13,6 +13,10 @@ Partial Public Class Main
         Else
             ' In the non-DPI mode the entered number is converted with the current resolution
             ' before it is passed to wm density, which takes a DPI value.
+            If Not IsNumeric(DensNum.Text) Then
+                Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+                Exit Sub
+            End If
             SC("adb -s " & ConnDevice.Text & " shell wm density " & GetDensDPI(DensNum.Text.ToString, GetReso()))
         End If
         SnackBar(Me, "修改完成！", 3000)

@@ -138,8 +138,7 @@ Partial Public Class Main
         OpenFileDialog1.Filter = "Android安装包 | *.apk"
         OpenFileDialog1.RestoreDirectory = False
         InsPkg.Text = "安装中..."
-        ' Lets the worker thread read ConnDevice.Text. It has to be set
-        ' before the thread starts.
+        ' Lets the worker thread read ConnDevice.Text. It has to be set before the thread starts.
         Control.CheckForIllegalCrossThreadCalls = False
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim thrd1 As New System.Threading.Thread(AddressOf InstallApk)

@@ -12,6 +12,7 @@ Partial Public Class Main
     Dim freshSpeed As Integer = My.Settings.freshCpuSpeed
     Dim colorNum As Integer = 0
     Dim t0 As Thread
+    Dim fetching As New Object
     Public Sub New()
         ' 此调用是设计器所必需的。
         InitializeComponent()
@@ -116,126 +117,128 @@ Partial Public Class Main
     ''' own label.
     ''' </summary>
     Public Sub GetDeviceData()
-        Dim cpu() As String
-        If ConnDevice.Text.Contains(":") Or ConnDevice.Text.Contains("tcp") Then
-            SetOnUI(LANDebug, "Text", "断开")
-        Else
-            SetOnUI(LANDebug, "Text", "网络调试")
-        End If
-
-        SetOnUI(brandlabel, "Text", "品牌：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand"))
-        SetOnUI(modelLabel, "Text", "型号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.model"))
-        SetOnUI(odmLabel, "Text", "代号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.odm.name"))
-
-        Try
-            ' Int throws on non-numeric output. The catch then shows N/A and leaves over14 with
-            ' its previous value.
-            Dim apiNumber = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.sdk"))
-            ' API 34 and above gets the option that lets apps with an old target SDK install.
-            ' Below that, over14 is a single space.
-            If apiNumber > 33 Then
-                over14 = " --bypass-low-target-sdk-block "
+        ' One fetch at a time, so a fetch for a newly chosen device writes after an older one.
+        SyncLock fetching
+            If ConnDevice.Text.Contains(":") Or ConnDevice.Text.Contains("tcp") Then
+                SetOnUI(LANDebug, "Text", "断开")
             Else
-                over14 = " "
+                SetOnUI(LANDebug, "Text", "网络调试")
             End If
-            SetOnUI(androidLabel, "Text", "系统：Android " & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.release"), vbCrLf, " ") & "(API" & apiNumber & ")")
-        Catch
-            SetOnUI(androidLabel, "Text", "系统：N/A")
-        End Try
 
-        ' An empty read, such as when the file does not exist, shows N/A.
-        Dim serial = runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/soc0/serial_number")
-        If serial = "" Then
-            SetOnUI(serialLabel, "Text", "主板id：N/A")
-        Else
-            SetOnUI(serialLabel, "Text", "主板id：" & serial)
-        End If
+            SetOnUI(brandlabel, "Text", "品牌：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand"))
+            SetOnUI(modelLabel, "Text", "型号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.model"))
+            SetOnUI(odmLabel, "Text", "代号：" & runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.odm.name"))
 
-        Try
-            cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /proc/cpuinfo | findstr Hardware"), ":")
-            ' If no line contains "Hardware", cpu(1) is out of range and the catch shows the
-            ' kernel architecture under a different caption.
-            SetOnUI(socLabel, "Text", "平台：" & cpu(1))
-        Catch
-            SetOnUI(socLabel, "Text", "系统架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -m"), vbCrLf, ""))
-        End Try
+            Try
+                ' Int throws on non-numeric output. The catch then shows N/A and leaves over14 with
+                ' its previous value.
+                Dim apiNumber = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.sdk"))
+                ' API 34 and above gets the option that lets apps with an old target SDK install.
+                ' Below that, over14 is a single space.
+                If apiNumber > 33 Then
+                    over14 = " --bypass-low-target-sdk-block "
+                Else
+                    over14 = " "
+                End If
+                SetOnUI(androidLabel, "Text", "系统：Android " & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.release"), vbCrLf, " ") & "(API" & apiNumber & ")")
+            Catch
+                SetOnUI(androidLabel, "Text", "系统：N/A")
+            End Try
 
-        SetOnUI(buildLabel, "Text", "编译版本：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.fingerprint"), vbCrLf, " "))
-
-        Try
-            Dim linux As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -r"), vbCrLf, "")
-            SetOnUI(linuxLabel, "Text", "内核版本：" & linux)
-        Catch
-            SetOnUI(linuxLabel, "Text", "内核版本：" & "N/A")
-        End Try
-        SetOnUI(archLabel, "Text", "CPU架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.cpu.abi"), vbCrLf, ""))
-
-        Try
-            If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size").Contains("Override size") Then
-                ' When the size has been overridden, the output holds both lines. Only the text
-                ' after "Override size: " is kept, e.g. "Physical size: 1080x2400 Override size:
-                ' 720x1600" gives "720x1600".
-                Dim reso = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Override size: ")
-                SetOnUI(resoLabel, "Text", "分辨率：" & reso(1))
+            ' An empty read, such as when the file does not exist, shows N/A.
+            Dim serial = runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/soc0/serial_number")
+            If serial = "" Then
+                SetOnUI(serialLabel, "Text", "主板id：N/A")
             Else
-                SetOnUI(resoLabel, "Text", "分辨率：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Physical size: ", ""))
+                SetOnUI(serialLabel, "Text", "主板id：" & serial)
             End If
-        Catch
-            SetOnUI(resoLabel, "Text", "分辨率：" & "N/A")
-        End Try
-        Try
-            If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density").Contains("Override density") Then
-                Dim dens = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Override density: ")
-                SetOnUI(densLabel, "Text", "显示密度：" & dens(1))
-            Else
-                SetOnUI(densLabel, "Text", "显示密度：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Physical density: ", ""))
-            End If
-        Catch
-            SetOnUI(densLabel, "Text", "显示密度：" & "N/A")
-        End Try
 
-        Try
-            Dim temp = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /proc/uptime"), " ")
-            ' The first field of /proc/uptime is seconds with a fraction; CInt rounds it, e.g.
-            ' "12345.67" gives 12346.
-            SetOnUI(startuplabel, "Text", "已开机：" & runCmd.GetTime(CInt(temp(0))))
-        Catch
-            SetOnUI(startuplabel, "Text", "已开机：" & "N/A")
-        End Try
+            Try
+                cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /proc/cpuinfo | findstr Hardware"), ":")
+                ' If no line contains "Hardware", cpu(1) is out of range and the catch shows the
+                ' kernel architecture under a different caption.
+                SetOnUI(socLabel, "Text", "平台：" & cpu(1))
+            Catch
+                SetOnUI(socLabel, "Text", "系统架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -m"), vbCrLf, ""))
+            End Try
 
-        Try
-            ' cpu is reused here as a scratch array. Any missing line or non-numeric field drops
-            ' into the catch and the whole battery line shows N/A.
-            cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr level"), ":")
-            Dim bat As String = CInt(cpu(1))
-            Dim victt1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr voltage")
-            Dim vicct2 = Split(victt1, "voltage: ")
-            Dim vicct3 As String
-            If victt1.Contains("Max charging voltage:") Then
-                ' With a "Max charging voltage:" line, splitting on "voltage: " gives three parts
-                ' and the battery value is the third. Millivolts become volts, e.g. 4012 gives
-                ' 4.012.
-                vicct3 = CDbl(Replace(vicct2(2), "voltage:", "")) / 1000
-            Else
-                vicct3 = CDbl(Replace(vicct2(1), "voltage:", "")) / 1000
+            SetOnUI(buildLabel, "Text", "编译版本：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.fingerprint"), vbCrLf, " "))
+
+            Try
+                Dim linux As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -r"), vbCrLf, "")
+                SetOnUI(linuxLabel, "Text", "内核版本：" & linux)
+            Catch
+                SetOnUI(linuxLabel, "Text", "内核版本：" & "N/A")
+            End Try
+            SetOnUI(archLabel, "Text", "CPU架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.cpu.abi"), vbCrLf, ""))
+
+            Try
+                If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size").Contains("Override size") Then
+                    ' When the size has been overridden, the output holds both lines. Only the text
+                    ' after "Override size: " is kept, e.g. "Physical size: 1080x2400 Override size:
+                    ' 720x1600" gives "720x1600".
+                    Dim reso = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Override size: ")
+                    SetOnUI(resoLabel, "Text", "分辨率：" & reso(1))
+                Else
+                    SetOnUI(resoLabel, "Text", "分辨率：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Physical size: ", ""))
+                End If
+            Catch
+                SetOnUI(resoLabel, "Text", "分辨率：" & "N/A")
+            End Try
+            Try
+                If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density").Contains("Override density") Then
+                    Dim dens = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Override density: ")
+                    SetOnUI(densLabel, "Text", "显示密度：" & dens(1))
+                Else
+                    SetOnUI(densLabel, "Text", "显示密度：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Physical density: ", ""))
+                End If
+            Catch
+                SetOnUI(densLabel, "Text", "显示密度：" & "N/A")
+            End Try
+
+            Try
+                Dim temp = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /proc/uptime"), " ")
+                ' The first field of /proc/uptime is seconds with a fraction; CInt rounds it, e.g.
+                ' "12345.67" gives 12346.
+                SetOnUI(startuplabel, "Text", "已开机：" & runCmd.GetTime(CInt(temp(0))))
+            Catch
+                SetOnUI(startuplabel, "Text", "已开机：" & "N/A")
+            End Try
+
+            Try
+                ' cpu is reused here as a scratch array. Any missing line or non-numeric field drops
+                ' into the catch and the whole battery line shows N/A.
+                cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr level"), ":")
+                Dim bat As String = CInt(cpu(1))
+                Dim victt1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr voltage")
+                Dim vicct2 = Split(victt1, "voltage: ")
+                Dim vicct3 As String
+                If victt1.Contains("Max charging voltage:") Then
+                    ' With a "Max charging voltage:" line, splitting on "voltage: " gives three parts
+                    ' and the battery value is the third. Millivolts become volts, e.g. 4012 gives
+                    ' 4.012.
+                    vicct3 = CDbl(Replace(vicct2(2), "voltage:", "")) / 1000
+                Else
+                    vicct3 = CDbl(Replace(vicct2(1), "voltage:", "")) / 1000
+                End If
+                cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
+                ' The temperature is reported in tenths of a degree, e.g. 312 gives 31.2 ℃.
+                Dim temper As String = CDbl(cpu(1)) / 10
+                SetOnUI(batLabel, "Text", "电池信息：" & bat & "%  " & vicct3 & "V  " & temper & "℃")
+            Catch
+                SetOnUI(batLabel, "Text", "电池信息：" & "N/A")
+            End Try
+            ' The flag is set at the first device read whatever the brand, before the notice, so a
+            ' later read does not show it again.
+            If My.Settings.miSafeDebug = False Then
+                My.Settings.miSafeDebug = True
+                Dim vb1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand")
+                If vb1.Contains("Redmi") Or vb1.Contains("Xiaomi") Or vb1.Contains("BlackShark") Then
+                    runCmd.Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
+                End If
+                My.Settings.Save()
             End If
-            cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
-            ' The temperature is reported in tenths of a degree, e.g. 312 gives 31.2 ℃.
-            Dim temper As String = CDbl(cpu(1)) / 10
-            SetOnUI(batLabel, "Text", "电池信息：" & bat & "%  " & vicct3 & "V  " & temper & "℃")
-        Catch
-            SetOnUI(batLabel, "Text", "电池信息：" & "N/A")
-        End Try
-        ' The flag is set at the first device read whatever the brand, before the notice, so a
-        ' second read running at the same time does not show it again.
-        If My.Settings.miSafeDebug = False Then
-            My.Settings.miSafeDebug = True
-            Dim vb1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand")
-            If vb1.Contains("Redmi") Or vb1.Contains("Xiaomi") Or vb1.Contains("BlackShark") Then
-                runCmd.Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
-            End If
-            My.Settings.Save()
-        End If
+        End SyncLock
     End Sub
 
     ''' <summary>

@@ -158,7 +158,7 @@ Public Class HomeAndApps
         Assert.Equal({False}, onWorker.Distinct)
         Assert.Equal("网络调试", App.Main.LANDebug.Text)
         App.UI(Sub() App.Main.ConnDevice.SelectedIndex = 1)
-        Assert.Equal("断开", App.Main.LANDebug.Text)
+        App.WaitFor("断开", Function() App.Main.LANDebug.Text)
 
         ' With a second phone plugged in, the chosen one is switched to tcpip and reached.
         Dim second = App.Phone("R58N91ABCD")

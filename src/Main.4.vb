@@ -13,10 +13,7 @@ Partial Public Class Main
         Else
             ' In the non-DPI mode the entered number is converted with the current resolution
             ' before it is passed to wm density, which takes a DPI value.
-            If Not IsNumeric(DensNum.Text) Then
-                Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
-                Exit Sub
-            End If
+            If Not IsNumber(Me, DensNum.Text) Then Exit Sub
             SC("adb -s " & ConnDevice.Text & " shell wm density " & GetDensDPI(DensNum.Text.ToString, GetReso()))
         End If
         SnackBar(Me, "修改完成！", 3000)
@@ -362,10 +359,7 @@ Partial Public Class Main
     Private Sub ChangeBatVol_Click(sender As Object, e As EventArgs) Handles ChangeBatVol.Click
         Dim temp As Double
         ' Text that is not a number gets a message before the confirmation box appears.
-        If Not IsNumeric(BatVol.Text) Then
-            Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
-            Exit Sub
-        End If
+        If Not IsNumber(Me, BatVol.Text) Then Exit Sub
         temp = CDbl(BatVol.Text)
         Dim s = Msgbox2(Me, "二次确认", "修改电池温度为 " & temp & "℃ ?", "确定", True, "取消")
         If s = "OK" Then

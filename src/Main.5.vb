@@ -27,10 +27,7 @@ Partial Public Class Main
 
     Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
         Dim result As String
-        If Not IsNumeric(LockScrDura.Text) Then
-            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
-            Exit Sub
-        End If
+        If Not runCmd.IsNumber(Me, LockScrDura.Text) Then Exit Sub
         result = runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
         Select Case result
             Case "OK"

@@ -41,10 +41,7 @@ aa:
     Private Sub FreshSpeedbtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
 
         ' The text is compared as a number. Rates faster than 1000 ms need confirmation first.
-        If Not IsNumeric(FreshSpeedText.Text) Then
-            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
-            Exit Sub
-        End If
+        If Not runCmd.IsNumber(Me, FreshSpeedText.Text) Then Exit Sub
         If FreshSpeedText.Text < 1000 Then
             If runCmd.Msgbox2(Me, "警告", "刷新率太高会增加额外CPU负载，影响结果准确性", "继续设置", True, "放弃") = "Cancel" Then
 

@@ -89,6 +89,12 @@ Module runCmd
         Msgbox2 = msg.ShowDialog(form).ToString
     End Function
 
+    ' Text that is not a number gets a message, and the caller stops.
+    Public Function IsNumber(form As Form, text As String) As Boolean
+        If IsNumeric(text) Then Return True
+        Msgbox2(form, "ERROR", "请输入数字！", "确定", False, "取消")
+        Return False
+    End Function
     Public Sub SnackBar(form As Form, content As String, Optional duration As Integer = 3000)
         Dim sbar = New MaterialSkin.Controls.MaterialSnackBar(content, duration)
         sbar.Show(form)

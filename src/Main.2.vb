@@ -47,7 +47,7 @@ Partial Public Class Main
         TabPage9.BackColor = Color.WhiteSmoke
         TabPage10.BackColor = Color.WhiteSmoke
 
-        ' Main_Load2 restores this width on every activation, so the lasting width comes from
+        ' Main_Activated restores this width on every activation, so the lasting width comes from
         ' xpkjWidth, not from Width.
         xpkjWidth = 960
         Me.Height = 580
@@ -244,12 +244,12 @@ Partial Public Class Main
     ''' <summary>
     ''' Runs on each activation and resets the size, undoing any manual resize.
     ''' </summary>
-    Private Sub Main_Load2(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub Main_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         Me.Height = 580
         Me.Width = xpkjWidth
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged
+    Private Sub MaterialTabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged
         Select Case MaterialTabControl1.SelectedIndex
             Case 0
                 runCmd.CheckConnection(Me)

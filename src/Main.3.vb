@@ -119,7 +119,7 @@ Partial Public Class Main
         Return sta
     End Function
 
-    Private Sub MaterialButton2_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
+    Private Sub EnablePkg_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
         If Not GetApkExist() Then
             runCmd.Msgbox2(Me, "ERROR", pkg.Text & "不存在，请检查包名！", "确定", True, "取消")
             Return
@@ -305,7 +305,7 @@ Partial Public Class Main
                         ' agreement. Proceeding therefore requires "Cancel".
                         If runCmd.Msgbox2(Me, "最后一次警告！", "继续则代表您同意承担全部责任，一切后果与作者和软件无关！", "取消", True, "同意，一切后果由我个人承担") = "Cancel" Then '四次确认
                             ' The flags --user 0 and -k remove the app for user 0 only, and the
-                            ' package stays on the system partition. ExtApk2_Click can restore it
+                            ' package stays on the system partition. ExtApk_MouseWheel can restore it
                             ' with install-existing.
                             If runCmd.SC("adb -s " & ConnDevice.Text & " shell pm uninstall -k --user 0 " & pkg.Text).Contains("Success") Then '卸载软件
                                 runCmd.SnackBar(Me, "已卸载系统软件 " & pkg.Text, 3000)
@@ -378,7 +378,7 @@ Partial Public Class Main
     ''' Runs on a mouse-wheel event over the extract button, not on a click, and once per wheel
     ''' event. It skips the existence check.
     ''' </summary>
-    Private Sub ExtApk2_Click(sender As Object, e As EventArgs) Handles ExtApk.MouseWheel
+    Private Sub ExtApk_MouseWheel(sender As Object, e As EventArgs) Handles ExtApk.MouseWheel
         If runCmd.SC("adb -s " & ConnDevice.Text & " shell cmd package install-existing " & pkg.Text).Contains("installed for user") Then
             runCmd.Msgbox2(Me, "完成", "已重新安装系统软件 " & pkg.Text, "确定", False, "取消")
         End If
@@ -410,7 +410,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Both branches must list the same 18 checkboxes. Add any new checkbox to both.
     ''' </summary>
-    Private Sub MaterialSwitch2_CheckedChanged(sender As Object, e As EventArgs) Handles ChooseAll.CheckedChanged
+    Private Sub ChooseAll_CheckedChanged(sender As Object, e As EventArgs) Handles ChooseAll.CheckedChanged
         If ChooseAll.Checked = True Then
             gsf.Checked = True
             yy.Checked = True

@@ -5,7 +5,7 @@ Imports MaterialSkin
 Partial Public Class Main
     Inherits MaterialSkin.Controls.MaterialForm
 
-    Private Sub MaterialButton4_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
+    Private Sub ChangeDens_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
         ' Option Compare Text makes this comparison, and the Select Case labels below,
         ' case-insensitive. An item must be selected, or SelectedItem.ToString throws.
         If DensType.SelectedItem.ToString = "DPI" Then
@@ -256,7 +256,7 @@ Partial Public Class Main
     ''' colorNum runs 1 to 5 and wraps. After case 5 it is set to 0, so the next click applies case
     ''' 1 again. The chosen number is saved to DThemeNum.
     ''' </summary>
-    Private Sub MaterialButton2_Click_1(sender As Object, e As EventArgs) Handles SwitchTheme.Click
+    Private Sub SwitchTheme_Click(sender As Object, e As EventArgs) Handles SwitchTheme.Click
         colorNum += 1
         Select Case colorNum
             Case 1
@@ -379,11 +379,11 @@ Partial Public Class Main
     ''' Bound to MouseMove, so this only updates the label while dragging. The value is applied on
     ''' MouseUp. A slider value of 25 gives 1x, and 50 gives 2x.
     ''' </summary>
-    Private Sub SysFontSlider_Scroll(sender As Object, e As EventArgs) Handles SysFontSlider.MouseMove
+    Private Sub SysFontSlider_MouseMove(sender As Object, e As EventArgs) Handles SysFontSlider.MouseMove
         FontSetInfo.Text = "设定倍数：" & SysFontSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub SysFontSlider_Click2(sender As Object, e As EventArgs) Handles SysFontSlider.MouseUp
+    Private Sub SysFontSlider_MouseUp(sender As Object, e As EventArgs) Handles SysFontSlider.MouseUp
         ' The scale is recomputed from the slider here, so it always matches the label set while
         ' dragging.
         SC("adb -s " & ConnDevice.Text & " shell settings put system font_scale " & SysFontSlider.Value * 0.04)
@@ -394,21 +394,21 @@ Partial Public Class Main
     ''' <summary>
     ''' Only the label changes here. No command is sent from this slider.
     ''' </summary>
-    Private Sub WinAnmiSlider_Click(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseMove
+    Private Sub WinAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseMove
         AniSpeedW.Text = "窗口：" & WinAnmiSlider.Value * 0.04 & "x"
     End Sub
 
     ''' <summary>
     ''' Only the label changes here. No command is sent from this slider.
     ''' </summary>
-    Private Sub DuraAnmiSlider_Click(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseMove
+    Private Sub DuraAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseMove
         AniSpeedD.Text = "过渡：" & DuraAnmiSlider.Value * 0.04 & "x"
     End Sub
 
     ''' <summary>
     ''' Each checked box sends its own pm enable. With nothing checked, only the snackbar appears.
     ''' </summary>
-    Private Sub MaterialButton10_Click(sender As Object, e As EventArgs) Handles EnableAll.Click
+    Private Sub EnableAll_Click(sender As Object, e As EventArgs) Handles EnableAll.Click
         If bk.Checked = True Then
             SC("adb -s " & ConnDevice.Text & " shell pm enable com.google.android.apps.podcasts")
         End If

@@ -3,29 +3,29 @@ Imports System.IO
 Partial Public Class Main
     Inherits MaterialSkin.Controls.MaterialForm
 
-    Private Sub ProgAnmiSlider_Click(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseMove
+    Private Sub ProgAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseMove
         AniSpeedP.Text = "程序：" & ProgAnmiSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub WinAnmiSlider_Click2(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseUp
+    Private Sub WinAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseUp
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put global window_animation_scale " & WinAnmiSlider.Value * 0.04)
         AniSpeedW.Text = "窗口：" & WinAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "窗口动画倍数：" & WinAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
 
-    Private Sub DuraAnmiSlider_Click2(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseUp
+    Private Sub DuraAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseUp
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put global transition_animation_scale " & DuraAnmiSlider.Value * 0.04)
         AniSpeedD.Text = "过渡：" & DuraAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "过渡动画倍数：" & DuraAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
 
-    Private Sub ProgAnmiSlider_Click2(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseUp
+    Private Sub ProgAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseUp
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put global animator_duration_scale " & ProgAnmiSlider.Value * 0.04)
         AniSpeedP.Text = "程序：" & ProgAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "程序动画倍数：" & ProgAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
 
-    Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
+    Private Sub AutoLockScreen_Click(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
         Dim result As String
         If Not runCmd.IsNumber(Me, LockScrDura.Text) Then Exit Sub
         result = runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
@@ -52,7 +52,7 @@ Partial Public Class Main
         runCmd.SnackBar(Me, "返回键", 500)
     End Sub
 
-    Private Sub LSBtn_Clic1k(sender As Object, e As MouseEventArgs) Handles LSBtn.MouseUp
+    Private Sub LSBtn_MouseUp(sender As Object, e As MouseEventArgs) Handles LSBtn.MouseUp
         Select Case e.Button
             Case MouseButtons.Left
                 runCmd.InputKeyevent("26", ConnDevice.Text)
@@ -80,7 +80,7 @@ Partial Public Class Main
         runCmd.SnackBar(Me, "音量-", 500)
     End Sub
 
-    Private Sub SCBtn_Click(sender As Object, e As MouseEventArgs) Handles SCBtn.MouseUp
+    Private Sub SCBtn_MouseUp(sender As Object, e As MouseEventArgs) Handles SCBtn.MouseUp
         Select Case e.Button
             Case MouseButtons.Left
                 Dim filn = Now.ToString("yyyy-MM-dd_HH-mm-ss")
@@ -218,7 +218,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub MaterialSwitch1_CheckedChanged(sender As Object, e As EventArgs) Handles AllowDg.CheckedChanged
+    Private Sub AllowDg_CheckedChanged(sender As Object, e As EventArgs) Handles AllowDg.CheckedChanged
         If AllowDg.Checked = True Then
             My.Settings.allowDowngrade = True
         Else
@@ -227,7 +227,7 @@ Partial Public Class Main
         My.Settings.Save()
     End Sub
 
-    Private Sub MaterialButton6_Click(sender As Object, e As EventArgs) Handles SavaPath.Click
+    Private Sub SavaPath_Click(sender As Object, e As EventArgs) Handles SavaPath.Click
         My.Settings.pushFilePath = RePathOnPhone.Text
         My.Settings.Save()
     End Sub
@@ -238,7 +238,7 @@ Partial Public Class Main
         runCmd.SnackBar(Me, "已设置默认启动页面", 3000)
     End Sub
 
-    Private Sub commandText_Click(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
+    Private Sub commandText_KeyDown(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
         If e.KeyCode = Keys.Enter Then
             If My.Settings.clearO = True Then
                 resultArea.Text = ""
@@ -346,7 +346,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub MaterialButton11_Click(sender As Object, e As EventArgs) Handles LogInfo.Click
+    Private Sub LogInfo_Click(sender As Object, e As EventArgs) Handles LogInfo.Click
         Try
             Process.Start("Log\history.txt")
         Catch
@@ -502,7 +502,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Label61_Click(sender As Object, e As EventArgs) Handles MouseHint.Click
+    Private Sub MouseHint_Click(sender As Object, e As EventArgs) Handles MouseHint.Click
 
     End Sub
 

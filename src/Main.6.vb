@@ -38,7 +38,7 @@ aa:
         GoTo aa
     End Sub
 
-    Private Sub FreshSpeedbtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
+    Private Sub FreshSpeedBtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
 
         ' The text is compared as a number. Rates faster than 1000 ms need confirmation first.
         If Not runCmd.IsNumber(Me, FreshSpeedText.Text) Then Exit Sub
@@ -62,23 +62,23 @@ aa:
         runCmd.JumpWeb("https://video.example/u/100001")
     End Sub
 
-    Private Sub ExtApk2_Click(sender As Object, e As MouseEventArgs) Handles ExtApk.MouseWheel
+    Private Sub ExtApk_MouseWheel(sender As Object, e As MouseEventArgs) Handles ExtApk.MouseWheel
 
     End Sub
 
-    Private Sub WinAnmiSlider_Click_1(sender As Object, e As EventArgs) Handles WinAnmiSlider.Click
+    Private Sub WinAnmiSlider_Click(sender As Object, e As EventArgs) Handles WinAnmiSlider.Click
 
     End Sub
 
-    Private Sub WinAnmiSlider_Click(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseMove
+    Private Sub WinAnmiSlider_MouseMove(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseMove
 
     End Sub
 
-    Private Sub WinAnmiSlider_Click2(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseUp
+    Private Sub WinAnmiSlider_MouseUp(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseUp
 
     End Sub
 
-    Private Sub ChangeOpa_Click_1(sender As Object, e As EventArgs) Handles ChangeOpaPlus.Click
+    Private Sub ChangeOpaPlus_Click(sender As Object, e As EventArgs) Handles ChangeOpaPlus.Click
         ' At 1 or above, this click only clamps the value and disables the button. The limit is
         ' therefore enforced one click after it is reached.
         If opa >= 1 Then

@@ -4,7 +4,7 @@ Public Class newScriptFile2Gen
         TextBox3.Text = Now()
     End Sub
 
-    Private Sub ChangeBatPer_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
+    Private Sub CreateNew_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
         ' The file is written as UTF-8, so chcp 65001 comes first to let cmd show the Chinese echo
         ' lines.
         TextBox4.Text = "chcp 65001" & vbCrLf & "@echo off " & vbCrLf & "echo 脚本名称[" & TextBox1.Text & "]" & vbCrLf & "echo 作者[" & TextBox2.Text & "]" & vbCrLf & "echo 创建日期[" & TextBox3.Text & "]" & vbCrLf & vbCrLf & "rem ======= 请从以下位置开始编辑脚本 =======" & vbCrLf & vbCrLf & ""

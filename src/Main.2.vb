@@ -48,8 +48,8 @@ Partial Public Class Main
         TabPage10.BackColor = Color.WhiteSmoke
 
         ' Main_Activated restores this width on every activation, so the lasting width comes from
-        ' xpkjWidth, not from Width.
-        xpkjWidth = 960
+        ' windowWidth, not from Width.
+        windowWidth = 960
         Me.Height = 580
         Me.Width = 960
 
@@ -209,22 +209,22 @@ Partial Public Class Main
                 ' cpu is reused here as a scratch array. Any missing line or non-numeric field drops
                 ' into the catch and the whole battery line shows N/A.
                 cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr level"), ":")
-                Dim bat As String = CInt(cpu(1))
-                Dim victt1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr voltage")
-                Dim vicct2 = Split(victt1, "voltage: ")
-                Dim vicct3 As String
-                If victt1.Contains("Max charging voltage:") Then
+                Dim batLevel As String = CInt(cpu(1))
+                Dim voltageLine = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr voltage")
+                Dim voltageParts = Split(voltageLine, "voltage: ")
+                Dim voltage As String
+                If voltageLine.Contains("Max charging voltage:") Then
                     ' With a "Max charging voltage:" line, splitting on "voltage: " gives three parts
                     ' and the battery value is the third. Millivolts become volts, e.g. 4012 gives
                     ' 4.012.
-                    vicct3 = CDbl(Replace(vicct2(2), "voltage:", "")) / 1000
+                    voltage = CDbl(Replace(voltageParts(2), "voltage:", "")) / 1000
                 Else
-                    vicct3 = CDbl(Replace(vicct2(1), "voltage:", "")) / 1000
+                    voltage = CDbl(Replace(voltageParts(1), "voltage:", "")) / 1000
                 End If
                 cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
                 ' The temperature is reported in tenths of a degree, e.g. 312 gives 31.2 ℃.
-                Dim temper As String = CDbl(cpu(1)) / 10
-                SetOnUI(batLabel, "Text", "电池信息：" & bat & "%  " & vicct3 & "V  " & temper & "℃")
+                Dim temperature As String = CDbl(cpu(1)) / 10
+                SetOnUI(batLabel, "Text", "电池信息：" & batLevel & "%  " & voltage & "V  " & temperature & "℃")
             Catch
                 SetOnUI(batLabel, "Text", "电池信息：" & "N/A")
             End Try
@@ -232,8 +232,8 @@ Partial Public Class Main
             ' later read does not show it again.
             If My.Settings.miSafeDebug = False Then
                 My.Settings.miSafeDebug = True
-                Dim vb1 = runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand")
-                If vb1.Contains("Redmi") Or vb1.Contains("Xiaomi") Or vb1.Contains("BlackShark") Then
+                Dim brand = runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.brand")
+                If brand.Contains("Redmi") Or brand.Contains("Xiaomi") Or brand.Contains("BlackShark") Then
                     runCmd.Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
                 End If
                 My.Settings.Save()
@@ -246,7 +246,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub Main_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         Me.Height = 580
-        Me.Width = xpkjWidth
+        Me.Width = windowWidth
     End Sub
 
     Private Sub MaterialTabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged

@@ -20,16 +20,16 @@ Partial Public Class Main
 
             '获取电压
             Dim batV As String
-            Dim batV_STR As String = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr voltage")
-            Dim batV_ARR() As String = Split(batV_STR, "voltage: ")
+            Dim voltageLine As String = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr voltage")
+            Dim voltageParts() As String = Split(voltageLine, "voltage: ")
             ' The voltage filter also matches "Max charging voltage:", which puts the battery
             ' reading at index 2. For example "Max charging voltage: 5000000 / voltage: 4123"
             ' splits into three parts, and the last holds 4123. Dividing by 1000 turns millivolts
             ' into volts, so 4123 shows as 4.123.
-            If batV_STR.Contains("Max charging voltage:") = True Then
-                batV = Replace(batV_ARR(2), "voltage:", "") / 1000
+            If voltageLine.Contains("Max charging voltage:") = True Then
+                batV = Replace(voltageParts(2), "voltage:", "") / 1000
             Else
-                batV = Replace(batV_ARR(1), "voltage:", "") / 1000
+                batV = Replace(voltageParts(1), "voltage:", "") / 1000
             End If
 
             '获取温度

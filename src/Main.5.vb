@@ -83,15 +83,15 @@ Partial Public Class Main
     Private Sub SCBtn_MouseUp(sender As Object, e As MouseEventArgs) Handles SCBtn.MouseUp
         Select Case e.Button
             Case MouseButtons.Left
-                Dim filn = Now.ToString("yyyy-MM-dd_HH-mm-ss")
-                runCmd.SC("adb -s " & ConnDevice.Text & " shell /system/bin/screencap -p /sdcard/" & filn & ".png")
-                runCmd.SnackBar(Me, "已保存 " & filn & ".png 在手机存储", 3000)
+                Dim fileName = Now.ToString("yyyy-MM-dd_HH-mm-ss")
+                runCmd.SC("adb -s " & ConnDevice.Text & " shell /system/bin/screencap -p /sdcard/" & fileName & ".png")
+                runCmd.SnackBar(Me, "已保存 " & fileName & ".png 在手机存储", 3000)
                 If My.Settings.PushToPc = True Then
-                    runCmd.SC("adb -s " & ConnDevice.Text & " pull /sdcard/" & filn & ".png """ & Application.StartupPath & "\Screenshots""")
-                    runCmd.SnackBar(Me, "已推送 " & filn & ".png 到Screenshots目录", 3000)
+                    runCmd.SC("adb -s " & ConnDevice.Text & " pull /sdcard/" & fileName & ".png """ & Application.StartupPath & "\Screenshots""")
+                    runCmd.SnackBar(Me, "已推送 " & fileName & ".png 到Screenshots目录", 3000)
                 End If
                 If My.Settings.PushToPcDel = True Then
-                    runCmd.SC("adb -s " & ConnDevice.Text & " shell rm /sdcard/" & filn & ".png")
+                    runCmd.SC("adb -s " & ConnDevice.Text & " shell rm /sdcard/" & fileName & ".png")
                 End If
             Case MouseButtons.Right
                 Process.Start("Screenshots")
@@ -134,9 +134,9 @@ Partial Public Class Main
 
     End Sub
     Private Sub SAR_Click(sender As Object, e As EventArgs) Handles SAR.Click
-        Dim StartupPA As String = Application.StartupPath & "\Script\" & FileBat.FileName
-        File.WriteAllText(StartupPA, BatScript.Text)
-        Process.Start(StartupPA)
+        Dim scriptPath As String = Application.StartupPath & "\Script\" & FileBat.FileName
+        File.WriteAllText(scriptPath, BatScript.Text)
+        Process.Start(scriptPath)
         runCmd.SnackBar(Me, "已启动", 3000)
     End Sub
     Private Sub PowerBtn_Click(sender As Object, e As EventArgs) Handles PowerBtn.Click
@@ -173,20 +173,20 @@ Partial Public Class Main
         time += TimerBat.Interval / 1000                    '此处除以1000，是为了将time的精度都转换到秒。以后会用到这样的转换 
         Dim ts As TimeSpan = New TimeSpan(TimeSpan.TicksPerSecond * time)
         'ts将time以秒为单位，转换为“时，分，秒”的格式
-        Dim str As String = ""
-        Dim btlv As String = ""
-        Dim bte As String = ""
-        Dim Str0 As String = ts.Hours.ToString("00") & ":" & ts.Minutes.ToString("00") & ":" & ts.Seconds.ToString("00")
+        Dim batInfo As String = ""
+        Dim batLevel As String = ""
+        Dim batTemp As String = ""
+        Dim stamp As String = ts.Hours.ToString("00") & ":" & ts.Minutes.ToString("00") & ":" & ts.Seconds.ToString("00")
         Try
-            str = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr ""temperature: level:""")
-            Arr = Split(str, "temperature:")
-            btlv = Replace(Arr(0), "level:", "")
-            bte = Math.Round(Arr(1) / 10, 2)
-            batSta.SelectedText = Str0 & "        " & CInt(btlv) & "            " & bte & vbCrLf
+            batInfo = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr ""temperature: level:""")
+            Arr = Split(batInfo, "temperature:")
+            batLevel = Replace(Arr(0), "level:", "")
+            batTemp = Math.Round(Arr(1) / 10, 2)
+            batSta.SelectedText = stamp & "        " & CInt(batLevel) & "            " & batTemp & vbCrLf
             batSta.Focus()
             batSta.ScrollToCaret()
         Catch
-            batSta.SelectedText = Str0 & "      设备已断开  " & vbCrLf
+            batSta.SelectedText = stamp & "      设备已断开  " & vbCrLf
         End Try
 
     End Sub
@@ -364,70 +364,70 @@ Partial Public Class Main
             runCmd.Msgbox2(Me, "ERROR", pkg.Text & "不存在，请检查包名！", "确定", False, "取消")
             Exit Sub
         End If
-        Dim lshow As String = runCmd.SC("adb -s " & ConnDevice.Text & " shell pm list package -3")
-        If lshow.Contains(pkg.Text) Then
+        Dim thirdPartyList As String = runCmd.SC("adb -s " & ConnDevice.Text & " shell pm list package -3")
+        If thirdPartyList.Contains(pkg.Text) Then
 
         Else
             runCmd.Msgbox2(Me, "ERROR", "本功能仅适用于第三方软件！", "确定", False, "取消")
             Exit Sub
         End If
 
-        Dim osv As Object '系统版本
-        Dim d5 As String '完整第一条命令
-        Dim d0 As Int32 = 0 '第一次调用值实体
-        Dim d1 As Int32 '第二次调用值实体
-        Dim st As String '状态信息
-        osv = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop " & "ro.build.version.sdk"))
-        Select Case osv
+        Dim sdk As Object '系统版本
+        Dim getBlockCommand As String '完整第一条命令
+        Dim setBlockCode As Int32 = 0 '第一次调用值实体
+        Dim getBlockCode As Int32 '第二次调用值实体
+        Dim state As String '状态信息
+        sdk = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop " & "ro.build.version.sdk"))
+        Select Case sdk
             Case < 25
                 runCmd.Msgbox2(Me, "ERROR", "本功能不支持安卓7.1.2以下的系统", "知道了", False, "取消")
                 Exit Sub
             Case 25
-                d0 = CInt(145)
+                setBlockCode = CInt(145)
             Case 26
-                d0 = CInt(151)
+                setBlockCode = CInt(151)
             Case 27
-                d0 = CInt(151)
+                setBlockCode = CInt(151)
             Case 28
-                d0 = CInt(152)
+                setBlockCode = CInt(152)
             Case 29
-                d0 = CInt(151)
+                setBlockCode = CInt(151)
             Case 30
-                d0 = CInt(156)
+                setBlockCode = CInt(156)
             Case 31
-                d0 = CInt(136)
+                setBlockCode = CInt(136)
             Case 32
-                d0 = CInt(136)
+                setBlockCode = CInt(136)
             Case 33
-                d0 = CInt(133)
+                setBlockCode = CInt(133)
             Case 34
-                d0 = CInt(134)
+                setBlockCode = CInt(134)
             Case 35
-                d0 = CInt(138)
+                setBlockCode = CInt(138)
             Case > 35
                 runCmd.Msgbox2(Me, "ERROR", "本功能不支持安卓15以上的系统", "知道了", False, "取消")
                 Exit Sub
         End Select
 
-        d1 = d0 + 1
-        d5 = "adb -s " & ConnDevice.Text & " shell service call package " & d1 & " s16 " & pkg.Text & " i32 0"
-        If runCmd.SC(d5).Contains("1") Then
-            st = "已被禁止卸载，是否允许？"
+        getBlockCode = setBlockCode + 1
+        getBlockCommand = "adb -s " & ConnDevice.Text & " shell service call package " & getBlockCode & " s16 " & pkg.Text & " i32 0"
+        If runCmd.SC(getBlockCommand).Contains("1") Then
+            state = "已被禁止卸载，是否允许？"
             Dim result As String
-            result = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & st, "允许", True, "取消")
+            result = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & state, "允许", True, "取消")
             Select Case result
                 Case "OK"
-                    runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & d0 & "  s16  " & pkg.Text & " i32 0 i32 0")
+                    runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & setBlockCode & "  s16  " & pkg.Text & " i32 0 i32 0")
                     runCmd.SnackBar(Me, "已允许卸载 " & pkg.Text, 3000)
             End Select
         Else
-            st = "当前可卸载，是否禁止卸载？"
+            state = "当前可卸载，是否禁止卸载？"
             Dim result As String
-            result = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & st, "禁止", True, "取消")
+            result = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & state, "禁止", True, "取消")
             Select Case result
                 Case "OK"
-                    runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & d0 & "  s16  " & pkg.Text & " i32 1 i32 0")
-                    If runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & d1 & " s16 " & pkg.Text & " i32 0").Contains("1") Then
+                    runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & setBlockCode & "  s16  " & pkg.Text & " i32 1 i32 0")
+                    If runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & getBlockCode & " s16 " & pkg.Text & " i32 0").Contains("1") Then
                         runCmd.SnackBar(Me, "已禁止卸载 " & pkg.Text, 3000)
                     Else
                         runCmd.SnackBar(Me, "当前系统不允许此操作，本功能不可用！" & pkg.Text, 3000)
@@ -444,8 +444,8 @@ Partial Public Class Main
         Label15.Visible = False
         Label36.Left = 40
         MaterialCard9.Left = 40
-        xpkjWidth = 450
-        Me.Width = xpkjWidth
+        windowWidth = 450
+        Me.Width = windowWidth
         Me.WindowState = FormWindowState.Minimized
         Me.WindowState = FormWindowState.Normal
     End Sub
@@ -463,14 +463,14 @@ Partial Public Class Main
             End If
         End If
         LANDebug.Text = "连接中..."
-        Dim thread As New Threading.Thread(AddressOf RunLABADB)
+        Dim thread As New Threading.Thread(AddressOf RunLANADB)
         thread.Start()
         LANDebug.Text = "网络调试"
     End Sub
-    Public Sub RunLABADB()
-        Dim ipa As String = Replace(Replace(Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet"), "/")(0), "inet ", ""), " ", "")
+    Public Sub RunLANADB()
+        Dim ip As String = Replace(Replace(Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet"), "/")(0), "inet ", ""), " ", "")
         If runCmd.SC("adb -s " & ConnDevice.Text & " tcpip 5555").Contains("restarting") Then
-            If runCmd.SC("adb connect " & ipa).Contains("connected") Then
+            If runCmd.SC("adb connect " & ip).Contains("connected") Then
                 runCmd.Msgbox2(Me, "连接成功！", "请在列表内选择网络设备，连接后即可断开数据线！", "确定", False, "确定")
                 Invoke(Sub() RefreshDevices.PerformClick())
             Else
@@ -507,8 +507,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub TimerDiag_Tick(sender As Object, e As EventArgs) Handles TimerDiag.Tick
-        n += 1
-        If n = 10 And My.Settings.showAlwaysFreeDiag = True Then
+        diagTicks += 1
+        If diagTicks = 10 And My.Settings.showAlwaysFreeDiag = True Then
             runCmd.Msgbox2(Me, "本工具永久免费，谨防倒卖！", "点击【我了解这是免费软件】查看官网与作者主页，且下次不再提示", "我了解这是免费软件", False, "取消")
             runCmd.JumpWeb("https://www.toolbox-site.example")
             runCmd.JumpWeb("https://space.bilibili.com/000000000")

@@ -15,7 +15,7 @@ Partial Public Class Main
     'Windows 窗体设计器所必需的
 
     Sub CpuFresher()
-aa:
+NextPass:
         ' Runs forever on its own thread. Each pass waits 90% of freshSpeed ms (1000 gives 900 ms)
         ' and then reads freshSpeed again, so a new rate applies from the next pass.
         Threading.Thread.Sleep(freshSpeed * 0.9)
@@ -35,7 +35,7 @@ aa:
                 SetOnUI(buildLabel, "Width", 725)
             End Try
         Next
-        GoTo aa
+        GoTo NextPass
     End Sub
 
     Private Sub FreshSpeedBtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
@@ -142,8 +142,8 @@ aa:
 
     Private Sub BatStaStart_Click(sender As Object, e As EventArgs) Handles BatStaStart.Click
         ' The button's own click count toggles sampling. Odd counts start and even counts stop:
-        ' iAT=1 gives 0.5 Mod 1 = 0.5 and starts, while iAT=2 gives 1 Mod 1 = 0 and stops.
-        iAT += 1
+        ' batStaClicks=1 gives 0.5 Mod 1 = 0.5 and starts, while batStaClicks=2 gives 1 Mod 1 = 0 and stops.
+        batStaClicks += 1
         '采样时间设置区域
         Dim sampleSel = SampleBat.SelectedItem.ToString
         ' The interval is set on every click, even one that stops. An unlisted item keeps the
@@ -163,7 +163,7 @@ aa:
                 TimerBat.Interval = 60000
         End Select
         time = 0
-        If (iAT / 2) Mod 1 = 0 Then
+        If (batStaClicks / 2) Mod 1 = 0 Then
         Else
             batSta.Text = ""
 
@@ -226,10 +226,10 @@ aa:
             DevicesList = Replace(DevicesList, "device", "")
             DevicesList = Replace(DevicesList, vbCrLf, "")
             Dim X As Integer = UBound(Split(DevicesList, vbTab))
-            Dim Arr = Split(DevicesList, vbTab, X)
+            Dim serials = Split(DevicesList, vbTab, X)
             ' The device list is only replaced in adb mode. The detail thread and the model query
             ' below run in every mode.
-            ConnDevice.DataSource = Arr
+            ConnDevice.DataSource = serials
         End If
         Control.CheckForIllegalCrossThreadCalls = False '失效线程
         t = New Threading.Thread(AddressOf GetDeviceData)

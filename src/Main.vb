@@ -36,15 +36,15 @@ Partial Public Class Main
     ''' Integer fields start at zero. A division by n or any other counter here before assignment
     ''' divides by zero.
     ''' </summary>
-    Dim iAT As Integer
-    Dim n As Integer
+    Dim batStaClicks As Integer
+    Dim diagTicks As Integer
     Dim defPage As Integer
     Dim time As Integer
     Dim sec As Integer
     Dim min As Integer
     Dim hor As Integer
     Dim tempBat As Integer
-    Dim xpkjWidth As Integer
+    Dim windowWidth As Integer
     Dim ActionNum As Integer
 
     'Required by the Windows Form Designer

@@ -49,18 +49,18 @@ Module runCmd
     Public Function GetPkg(pkg As Boolean, device As String)
         ' Splits on "/": for "mCurrentFocus=Window{1a2b u0 com.foo/com.foo.Main}", part 0 ends in
         ' "u0 com.foo" and part 1 is "com.foo.Main}".
-        Dim GetCmd = Split(SC("adb -s " & device & " shell dumpsys window | findstr mCurrentFocus"), "/")
+        Dim focus = Split(SC("adb -s " & device & " shell dumpsys window | findstr mCurrentFocus"), "/")
         If pkg Then
             Try
-                Dim pkgNum As Integer = UBound(Split(GetCmd(0), "u0 "))
-                GetPkg = Split(GetCmd(0), "u0 ")(pkgNum)
+                Dim pkgNum As Integer = UBound(Split(focus(0), "u0 "))
+                GetPkg = Split(focus(0), "u0 ")(pkgNum)
             Catch
                 ' No device, or output without a slash, lands here through an index error.
                 GetPkg = "获取中..."
             End Try
         Else
             Try
-                GetPkg = Replace(GetCmd(1), "}", "")
+                GetPkg = Replace(focus(1), "}", "")
             Catch
                 GetPkg = "获取中..."
             End Try

@@ -354,7 +354,7 @@ Public Class DisplayToSettings
             Assert.All(hidden, Sub(c) Assert.False(c.Visible))
             Assert.True(m.MaterialCard9.Visible)
         Finally
-            SetField("xpkjWidth", 960)
+            SetField("windowWidth", 960)
             App.UI(Sub()
                        m.WindowState = FormWindowState.Normal
                        m.Width = 960

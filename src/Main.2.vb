@@ -51,7 +51,7 @@ Partial Public Class Main
         ' windowWidth, not from Width.
         windowWidth = 960
         Me.Height = 580
-        Me.Width = 960
+        Me.Width = windowWidth
 
         runCmd.CheckConnection(Me)
 
@@ -165,10 +165,9 @@ Partial Public Class Main
             SetOnUI(buildLabel, "Text", "编译版本：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.fingerprint"), vbCrLf, " "))
 
             Try
-                Dim linux As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -r"), vbCrLf, "")
-                SetOnUI(linuxLabel, "Text", "内核版本：" & linux)
+                SetOnUI(linuxLabel, "Text", "内核版本：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell uname -r"), vbCrLf, ""))
             Catch
-                SetOnUI(linuxLabel, "Text", "内核版本：" & "N/A")
+                SetOnUI(linuxLabel, "Text", "内核版本：N/A")
             End Try
             SetOnUI(archLabel, "Text", "CPU架构：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.cpu.abi"), vbCrLf, ""))
 
@@ -183,7 +182,7 @@ Partial Public Class Main
                     SetOnUI(resoLabel, "Text", "分辨率：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size"), "Physical size: ", ""))
                 End If
             Catch
-                SetOnUI(resoLabel, "Text", "分辨率：" & "N/A")
+                SetOnUI(resoLabel, "Text", "分辨率：N/A")
             End Try
             Try
                 If runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density").Contains("Override density") Then
@@ -193,7 +192,7 @@ Partial Public Class Main
                     SetOnUI(densLabel, "Text", "显示密度：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density"), "Physical density: ", ""))
                 End If
             Catch
-                SetOnUI(densLabel, "Text", "显示密度：" & "N/A")
+                SetOnUI(densLabel, "Text", "显示密度：N/A")
             End Try
 
             Try
@@ -202,7 +201,7 @@ Partial Public Class Main
                 ' "12345.67" gives 12346.
                 SetOnUI(startuplabel, "Text", "已开机：" & runCmd.GetTime(CInt(temp(0))))
             Catch
-                SetOnUI(startuplabel, "Text", "已开机：" & "N/A")
+                SetOnUI(startuplabel, "Text", "已开机：N/A")
             End Try
 
             Try
@@ -226,7 +225,7 @@ Partial Public Class Main
                 Dim temperature As String = CDbl(cpu(1)) / 10
                 SetOnUI(batLabel, "Text", "电池信息：" & batLevel & "%  " & voltage & "V  " & temperature & "℃")
             Catch
-                SetOnUI(batLabel, "Text", "电池信息：" & "N/A")
+                SetOnUI(batLabel, "Text", "电池信息：N/A")
             End Try
             ' The flag is set at the first device read whatever the brand, before the notice, so a
             ' later read does not show it again.

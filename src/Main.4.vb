@@ -1,6 +1,5 @@
 Option Compare Text
 Imports System.Threading
-Imports Microsoft.Win32
 Imports MaterialSkin
 Partial Public Class Main
     Inherits MaterialSkin.Controls.MaterialForm
@@ -14,11 +13,11 @@ Partial Public Class Main
             ' In the non-DPI mode the entered number is converted with the current resolution
             ' before it is passed to wm density, which takes a DPI value.
             If Not IsNumber(Me, DensNum.Text) Then Exit Sub
-            SC("adb -s " & ConnDevice.Text & " shell wm density " & GetDensDPI(DensNum.Text.ToString, GetReso()))
+            SC("adb -s " & ConnDevice.Text & " shell wm density " & GetDensDPI(DensNum.Text, GetReso()))
         End If
         SnackBar(Me, "修改完成！", 3000)
         ' GetDens runs on its own thread, so this handler returns without waiting for it.
-        Dim th As New Thread(Sub() Call GetDens())
+        Dim th As New Thread(Sub() GetDens())
         th.Start()
     End Sub
 
@@ -137,8 +136,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub IconMargin_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IconMargin.SelectedIndexChanged
-        Dim list = IconMargin.SelectedItem.ToString
-        Select Case list
+        Select Case IconMargin.SelectedItem.ToString
             ' The blank entry sends nothing, so selecting it leaves the padding as it is.
             Case " "
             Case "0"
@@ -180,8 +178,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub StaIconNum2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StaIconNum2.SelectedIndexChanged
-        Dim list = StaIconNum2.SelectedItem.ToString
-        Select Case list
+        Select Case StaIconNum2.SelectedItem.ToString
             ' The blank entry sends nothing and shows no snackbar.
             Case " "
             Case "3"
@@ -349,8 +346,7 @@ Partial Public Class Main
 
     Private Sub ChangeBatPer_Click(sender As Object, e As EventArgs) Handles ChangeBatPer.Click
         ' The level is sent only when the dialog returns "OK", and it is sent as typed.
-        Dim s = Msgbox2(Me, "二次确认", "修改电量为 " & BatPer.Text & "% ?", "确定", True, "取消")
-        If s = "OK" Then
+        If Msgbox2(Me, "二次确认", "修改电量为 " & BatPer.Text & "% ?", "确定", True, "取消") = "OK" Then
             SC("adb -s " & ConnDevice.Text & " shell dumpsys battery set level " & BatPer.Text)
             SnackBar(Me, "已修改电量为 " & BatPer.Text & "%", 3000)
         End If
@@ -361,8 +357,7 @@ Partial Public Class Main
         ' Text that is not a number gets a message before the confirmation box appears.
         If Not IsNumber(Me, BatVol.Text) Then Exit Sub
         temp = CDbl(BatVol.Text)
-        Dim s = Msgbox2(Me, "二次确认", "修改电池温度为 " & temp & "℃ ?", "确定", True, "取消")
-        If s = "OK" Then
+        If Msgbox2(Me, "二次确认", "修改电池温度为 " & temp & "℃ ?", "确定", True, "取消") = "OK" Then
             ' Nothing is sent below absolute zero. Only the warning box appears.
             If temp < -273.15 Then
                 Msgbox2(Me, "?????", "开尔文的棺材板压不住了！", "确定", False, "取消")

@@ -26,14 +26,12 @@ Partial Public Class Main
     End Sub
 
     Private Sub AutoLockScreen_Click(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
-        Dim result As String
         If Not runCmd.IsNumber(Me, LockScrDura.Text) Then Exit Sub
-        result = runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
-        Select Case result
+        Select Case runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
             Case "OK"
                 runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put system screen_off_timeout " & LockScrDura.Text * 1000)
                 runCmd.SnackBar(Me, "已修改自动锁屏时间为 " & LockScrDura.Text & "s", 3000)
-                LockDuraNow.Text = "当前锁屏时间：" & Replace((runCmd.SC("adb -s " & ConnDevice.Text & " shell settings get system screen_off_timeout")), vbCrLf, "") / 1000 & " s"
+                LockDuraNow.Text = "当前锁屏时间：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell settings get system screen_off_timeout"), vbCrLf, "") / 1000 & " s"
         End Select
     End Sub
 
@@ -99,9 +97,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub RebootBtn_Click(sender As Object, e As EventArgs) Handles RebootBtn.Click
-        Dim result As String
-        result = runCmd.Msgbox2(Me, "二次确认", "重启?", "确定", True, "取消")
-        Select Case result
+        Select Case runCmd.Msgbox2(Me, "二次确认", "重启?", "确定", True, "取消")
 
             Case "OK"
                 runCmd.SC("adb -s " & ConnDevice.Text & " shell reboot")
@@ -111,9 +107,7 @@ Partial Public Class Main
 
     End Sub
     Private Sub FBBtn_Click(sender As Object, e As EventArgs) Handles FBBtn.Click
-        Dim result As String
-        result = runCmd.Msgbox2(Me, "二次确认", "进入Fastboot模式?", "确定", True, "取消")
-        Select Case result
+        Select Case runCmd.Msgbox2(Me, "二次确认", "进入Fastboot模式?", "确定", True, "取消")
             Case "OK"
                 runCmd.SC("adb -s " & ConnDevice.Text & " reboot bootloader")
                 runCmd.SnackBar(Me, "已重启并进入Fastboot模式", 3000)
@@ -122,9 +116,7 @@ Partial Public Class Main
 
     End Sub
     Private Sub RecBtn_Click(sender As Object, e As EventArgs) Handles RecBtn.Click
-        Dim result As String
-        result = runCmd.Msgbox2(Me, "二次确认", "进入Recovery模式?", "确定", True, "取消")
-        Select Case result
+        Select Case runCmd.Msgbox2(Me, "二次确认", "进入Recovery模式?", "确定", True, "取消")
 
             Case "OK"
                 runCmd.SC("adb -s " & ConnDevice.Text & " reboot recovery")
@@ -140,9 +132,7 @@ Partial Public Class Main
         runCmd.SnackBar(Me, "已启动", 3000)
     End Sub
     Private Sub PowerBtn_Click(sender As Object, e As EventArgs) Handles PowerBtn.Click
-        Dim result As String
-        result = runCmd.Msgbox2(Me, "二次确认", "关机?", "确定", True, "取消")
-        Select Case result
+        Select Case runCmd.Msgbox2(Me, "二次确认", "关机?", "确定", True, "取消")
 
             Case "OK"
                 runCmd.SC("adb -s " & ConnDevice.Text & " reboot -p")
@@ -249,9 +239,7 @@ Partial Public Class Main
             End If
 
             If commandText.Text.Contains("--user 0") Then
-                Dim result As String
-                result = runCmd.Msgbox2(Me, "警告", "强制卸载系统软件可导致无法开机！", "取消操作", True, "继续卸载")
-                Select Case result
+                Select Case runCmd.Msgbox2(Me, "警告", "强制卸载系统软件可导致无法开机！", "取消操作", True, "继续卸载")
                     Case "OK"
                         Exit Sub
                 End Select
@@ -260,9 +248,7 @@ Partial Public Class Main
             If commandText.Text.StartsWith("adb") Then
 
             Else
-                Dim result As String
-                result = runCmd.Msgbox2(Me, "ERROR", "非ADB命令！", "确定", False, "取消")
-                Select Case result
+                Select Case runCmd.Msgbox2(Me, "ERROR", "非ADB命令！", "确定", False, "取消")
                     Case "OK"
                         commandText.Text = ""
                 End Select
@@ -377,33 +363,33 @@ Partial Public Class Main
         Dim setBlockCode As Int32 = 0 '第一次调用值实体
         Dim getBlockCode As Int32 '第二次调用值实体
         Dim state As String '状态信息
-        sdk = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop " & "ro.build.version.sdk"))
+        sdk = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.sdk"))
         Select Case sdk
             Case < 25
                 runCmd.Msgbox2(Me, "ERROR", "本功能不支持安卓7.1.2以下的系统", "知道了", False, "取消")
                 Exit Sub
             Case 25
-                setBlockCode = CInt(145)
+                setBlockCode = 145
             Case 26
-                setBlockCode = CInt(151)
+                setBlockCode = 151
             Case 27
-                setBlockCode = CInt(151)
+                setBlockCode = 151
             Case 28
-                setBlockCode = CInt(152)
+                setBlockCode = 152
             Case 29
-                setBlockCode = CInt(151)
+                setBlockCode = 151
             Case 30
-                setBlockCode = CInt(156)
+                setBlockCode = 156
             Case 31
-                setBlockCode = CInt(136)
+                setBlockCode = 136
             Case 32
-                setBlockCode = CInt(136)
+                setBlockCode = 136
             Case 33
-                setBlockCode = CInt(133)
+                setBlockCode = 133
             Case 34
-                setBlockCode = CInt(134)
+                setBlockCode = 134
             Case 35
-                setBlockCode = CInt(138)
+                setBlockCode = 138
             Case > 35
                 runCmd.Msgbox2(Me, "ERROR", "本功能不支持安卓15以上的系统", "知道了", False, "取消")
                 Exit Sub
@@ -413,18 +399,14 @@ Partial Public Class Main
         getBlockCommand = "adb -s " & ConnDevice.Text & " shell service call package " & getBlockCode & " s16 " & pkg.Text & " i32 0"
         If runCmd.SC(getBlockCommand).Contains("1") Then
             state = "已被禁止卸载，是否允许？"
-            Dim result As String
-            result = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & state, "允许", True, "取消")
-            Select Case result
+            Select Case runCmd.Msgbox2(Me, "状态", pkg.Text & " " & state, "允许", True, "取消")
                 Case "OK"
                     runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & setBlockCode & "  s16  " & pkg.Text & " i32 0 i32 0")
                     runCmd.SnackBar(Me, "已允许卸载 " & pkg.Text, 3000)
             End Select
         Else
             state = "当前可卸载，是否禁止卸载？"
-            Dim result As String
-            result = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & state, "禁止", True, "取消")
-            Select Case result
+            Select Case runCmd.Msgbox2(Me, "状态", pkg.Text & " " & state, "禁止", True, "取消")
                 Case "OK"
                     runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & setBlockCode & "  s16  " & pkg.Text & " i32 1 i32 0")
                     If runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & getBlockCode & " s16 " & pkg.Text & " i32 0").Contains("1") Then

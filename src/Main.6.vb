@@ -1,25 +1,14 @@
 Option Compare Text
-Imports System.ComponentModel
-Imports System.Drawing.Imaging
 Imports System.IO
-Imports System.Net.Sockets
-Imports Microsoft.VisualBasic.FileIO
-Imports MaterialSkin
-Imports MaterialSkin.Controls
-Imports Microsoft.VisualBasic.CompilerServices
-
 
 Partial Public Class Main
     Inherits MaterialSkin.Controls.MaterialForm
-
-    'Windows 窗体设计器所必需的
 
     Sub CpuFresher()
 NextPass:
         ' Runs forever on its own thread. Each pass waits 90% of freshSpeed ms (1000 gives 900 ms)
         ' and then reads freshSpeed again, so a new rate applies from the next pass.
         Threading.Thread.Sleep(freshSpeed * 0.9)
-        '--------------------------------上面打个标记
         Dim cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/system/cpu/cpu*/cpufreq/scaling_cur_freq"), vbCrLf)
         Dim i As Integer
         ' There are only twelve label slots, so any cores past cpu11 are not shown.
@@ -28,10 +17,10 @@ NextPass:
                 ' Turns kHz into MHz and subtracts one. For example, 1804800 kHz gives 1804.8,
                 ' CInt rounds that to 1805, and 1804 is shown. A core with no value throws here,
                 ' and its label is hidden.
-                SetOnUI(MaterialCard3.Controls("cpu" & CStr(i) & "Data"), "Text", "CPU " & i & ": " & CInt(cpu(i) / 1000) - 1)
-                SetOnUI(MaterialCard3.Controls("cpu" & CStr(i) & "Data"), "Visible", True)
+                SetOnUI(MaterialCard3.Controls("cpu" & i & "Data"), "Text", "CPU " & i & ": " & CInt(cpu(i) / 1000) - 1)
+                SetOnUI(MaterialCard3.Controls("cpu" & i & "Data"), "Visible", True)
             Catch
-                SetOnUI(MaterialCard3.Controls("cpu" & CStr(i) & "Data"), "Visible", False)
+                SetOnUI(MaterialCard3.Controls("cpu" & i & "Data"), "Visible", False)
                 SetOnUI(buildLabel, "Width", 725)
             End Try
         Next
@@ -142,13 +131,13 @@ NextPass:
 
     Private Sub BatStaStart_Click(sender As Object, e As EventArgs) Handles BatStaStart.Click
         ' The button's own click count toggles sampling. Odd counts start and even counts stop:
-        ' batStaClicks=1 gives 0.5 Mod 1 = 0.5 and starts, while batStaClicks=2 gives 1 Mod 1 = 0 and stops.
+        ' batStaClicks=1 gives 0.5 Mod 1 = 0.5 and starts, while batStaClicks=2 gives 1 Mod 1 = 0
+        ' and stops.
         batStaClicks += 1
         '采样时间设置区域
-        Dim sampleSel = SampleBat.SelectedItem.ToString
         ' The interval is set on every click, even one that stops. An unlisted item keeps the
         ' previous interval.
-        Select Case sampleSel
+        Select Case SampleBat.SelectedItem.ToString
             Case "1s"
                 TimerBat.Interval = 1000
             Case "3s"
@@ -170,11 +159,10 @@ NextPass:
             TimerBat.Enabled = True
             BatStaStart.Icon = My.Resources.stop_circle_outline
             BatStaStart.Text = "停止"
-            '------------------------------
             Dim batInfo As String
             ' The findstr pattern contains a space, so findstr matches lines that have either
             ' word. The level line comes before the temperature line.
-            batInfo = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr " & Chr(34) & "temperature: level:" & Chr(34))
+            batInfo = runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr ""temperature: level:""")
             Try
                 ' Arr(0) holds the level text and Arr(1) holds the temperature.
                 Arr = Split(batInfo, "temperature:")
@@ -183,7 +171,7 @@ NextPass:
                 Dim batTemp As Double = Arr(1) / 10
                 batTemp = Math.Round(batTemp, 2)
                 ' Writes the 00:00:00 row right away, so the first timer tick adds the next row.
-                batSta.SelectedText = "00:00:00        " & CType(CInt(batLevel), String) & "            " & batTemp & vbCrLf
+                batSta.SelectedText = "00:00:00        " & CInt(batLevel) & "            " & batTemp & vbCrLf
             Catch
                 batSta.SelectedText = "00:00:00      设备已断开  " & vbCrLf
             End Try

@@ -1,7 +1,5 @@
 Option Compare Text
 
-Imports System.Runtime.InteropServices
-
 Module runCmd
     Public Function SC(strCMD As String) As String
         Dim p As Process

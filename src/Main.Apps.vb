@@ -132,8 +132,6 @@ Partial Public Class Main
     End Sub
 
     Private Sub InsPkg_Click(sender As Object, e As EventArgs) Handles InsPkg.Click
-        Dim f = Application.StartupPath & "\Log\installer.txt"
-
         OpenFileDialog1.Title = "选择APK"
         OpenFileDialog1.Filter = "Android安装包 | *.apk"
         OpenFileDialog1.RestoreDirectory = False

@@ -280,7 +280,7 @@ NextPass:
 
         Dim batPath As String
         ' Scripts are read only from the Script folder under the startup path.
-        batPath = Application.StartupPath & "\Script" & "\" & FileBat.FileName
+        batPath = Application.StartupPath & "\Script\" & FileBat.FileName
         ' If the read fails, the editor and the simulate buttons are left as they were, but the
         ' previous script can no longer be saved under the new name.
         Try

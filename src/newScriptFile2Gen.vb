@@ -7,7 +7,7 @@ Public Class newScriptFile2Gen
     Private Sub CreateNew_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
         ' The file is written as UTF-8, so chcp 65001 comes first to let cmd show the Chinese echo
         ' lines.
-        TextBox4.Text = "chcp 65001" & vbCrLf & "@echo off " & vbCrLf & "echo 脚本名称[" & TextBox1.Text & "]" & vbCrLf & "echo 作者[" & TextBox2.Text & "]" & vbCrLf & "echo 创建日期[" & TextBox3.Text & "]" & vbCrLf & vbCrLf & "rem ======= 请从以下位置开始编辑脚本 =======" & vbCrLf & vbCrLf & ""
+        TextBox4.Text = "chcp 65001" & vbCrLf & "@echo off " & vbCrLf & "echo 脚本名称[" & TextBox1.Text & "]" & vbCrLf & "echo 作者[" & TextBox2.Text & "]" & vbCrLf & "echo 创建日期[" & TextBox3.Text & "]" & vbCrLf & vbCrLf & "rem ======= 请从以下位置开始编辑脚本 =======" & vbCrLf & vbCrLf
         Dim scriptPath As String = Application.StartupPath & "\Script\" & TextBox1.Text & ".bat"
         ' An existing script is never overwritten; the form stays open so another name can be
         ' tried.
